@@ -1,0 +1,64 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_BootStartHDProccess As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSplitButton1 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents Btn_Export_Boot_BMP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_Boot_JPG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_Boot_PNG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_Boot_DDS As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblBootSaveData As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnOpenBoot As System.Windows.Forms.Button
+    Friend WithEvents txtBoot_Adress As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip7 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Split_BootPrw_Panel As System.Windows.Forms.SplitContainer
+    Friend WithEvents Split_BootPrwTexture_Data As System.Windows.Forms.SplitContainer
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents TextureBox_4 As System.Windows.Forms.PictureBox
+    Friend WithEvents BootPrw_Image_Zoom_Slider As System.Windows.Forms.TrackBar
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents List_BootPrw_Panel As System.Windows.Forms.ListBox
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txt_BootPrwTexture_Height As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents BootPrw_TextureType As System.Windows.Forms.TextBox
+    Friend WithEvents txt_BootPrwTexture_Width As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip8 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Btn_BootPrwStartHDProccess As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSplitButton2 As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents Btn_Export_BootPrw_BMP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_BootPrw_JPG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_BootPrw_PNG As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Btn_Export_BootPrw_DDS As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblBootPrwSaveData As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnOpenBootPrw As System.Windows.Forms.Button
+    Friend WithEvents txtBootPrw_Adress As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents MenuStrip9 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Split_Glove_Panel As System.Windows.Forms.SplitContainer
+    Friend WithEvents Split_GloveTexture_Data As System.Windows.Forms.SplitContainer
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents TextureBox_5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Glove_Image_Zoom_Slider As System.Windows.Forms.TrackBar
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents List_Glove_Panel As System.Windows.Forms.ListBox
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txt_GloveTexture_Height As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,32 @@
+Imports Galteto_Pes
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents LanreLinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' This type name is not qualified, so it resolves only through a project-level import of
+    ''' System.Windows.Forms; removing that import breaks this line alone.
+    ''' </summary>
+    Friend WithEvents GaltetoCoToolStripMenuItem As ToolStripMenuItem
+
+    ''' <summary>
+    ''' Dim at class level makes this field Private to MainForm, and without WithEvents no Handles
+    ''' clause can attach to its events. It stays Nothing until assigned, so any use before that
+    ''' throws a NullReferenceException.
+    ''' </summary>
+    Dim Data_Edit As GaltetoPes
+    ''' <summary>
+    ''' FileSystemObject comes from the COM Scripting Runtime, so the project needs a reference to
+    ''' that type library. The field stays Nothing until an instance is created.
+    ''' </summary>
+    Dim Fs As Scripting.FileSystemObject
+
+End Class
