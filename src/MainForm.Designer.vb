@@ -610,7 +610,6 @@ Partial Public Class MainForm
         '
         Me.TabPage1.BackColor = System.Drawing.Color.White
         Me.TabPage1.Controls.Add(Me.Split_FaceHair_Panel)
-        Me.TabPage1.ImageKey = "(none)"
         Me.TabPage1.Location = New System.Drawing.Point(4, 22)
         Me.TabPage1.Name = "TabPage1"
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)

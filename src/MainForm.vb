@@ -19,14 +19,13 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Dim at class level makes this field Private to MainForm, and without WithEvents no Handles
-    ''' clause can attach to its events. It stays Nothing until assigned, so any use before that
-    ''' throws a NullReferenceException.
+    ''' clause can attach to its events. It packs the edited files for File > Save.
     ''' </summary>
-    Dim Data_Edit As GaltetoPes
+    Dim Data_Edit As New GaltetoPes
     ''' <summary>
-    ''' FileSystemObject comes from the COM Scripting Runtime, so the project needs a reference to
-    ''' that type library. The field stays Nothing until an instance is created.
+    ''' FileSystemObject comes from the COM Scripting Runtime (stubs/ stands in for it here). It is
+    ''' created with the form, so Open and Export can use it at once.
     ''' </summary>
-    Dim Fs As Scripting.FileSystemObject
+    Dim Fs As New Scripting.FileSystemObject
 
 End Class
