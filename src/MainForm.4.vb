@@ -420,11 +420,11 @@ Partial Public Class MainForm
                 BumpBuffer = br.ReadInt32
                 br.BaseStream.Seek(32 + ((BumpIndex + 1) * 12), SeekOrigin.Begin)
                 Bump2Buffer = br.ReadInt32
+                ' A zero next offset marks the last block, which runs to the end of the file.
+                If Bump2Buffer = 0 Then Bump2Buffer = FileLen(UnzlibPath)
                 br.BaseStream.Seek(0, SeekOrigin.Begin)
                 Header_1 = br.ReadBytes(BumpBuffer)
                 br.BaseStream.Seek(Bump2Buffer, SeekOrigin.Begin)
-                ' This needs the next entry's offset to be nonzero and not below BumpBuffer,
-                ' otherwise the tail length is wrong.
                 Header_2 = br.ReadBytes(FileLen(UnzlibPath) - Bump2Buffer)
                 br.BaseStream.Seek(0, SeekOrigin.Begin)
                 ImageCount = br.ReadByte
