@@ -149,7 +149,7 @@ Public Class HDChanger
                 ImageEditor(Application.StartupPath & "\docs\Temp\Hair\Texture - 0.dds.bmp", Int(txt_Width.Text), Int(txt_Height.Text), False, True, "Hair", "NewTexture")
                 Panel1.Visible = False
                 Panel2.BringToFront()
-                MainForm.Face_Hair.HD(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Hair\NewTexture.dds", Hair_DataBox.SelectedIndex, MainForm.List_FaceHair_Panel, True, False)
+                MainForm.Face_Hair.HD(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Hair\NewTexture.dds", Hair_DataBox.SelectedIndex, MainForm.List_FaceHair_Panel, False, True)
                 dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib")
                 If Save("Save Edited Hair File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Hair File Save", 5000, ToolTipIcon.Info)
