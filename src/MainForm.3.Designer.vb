@@ -9,6 +9,7 @@ Partial Class MainForm
     Friend WithEvents mnuSave_Glove As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuSave_Truf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HDProcessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents lblFaceSaveData As System.Windows.Forms.ToolStripLabel
     Friend WithEvents Split_Ball_Panel As System.Windows.Forms.SplitContainer

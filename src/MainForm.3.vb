@@ -290,6 +290,24 @@ Partial Public Class MainForm
             End If
         End If
     End Sub
+
+    ''' <summary>
+    ''' Opens HDProcess for the selected tab, with the kind that tab's "HD Proccess" button gives
+    ''' HDChanger; it does nothing while that button is disabled, before a file is open.
+    ''' </summary>
+    Private Sub HDProcessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HDProcessToolStripMenuItem.Click
+        Dim Buttons() As ToolStripButton = {Btn_FaceStartHDProccess, Btn_BallStartHDProccess, Btn_BootStartHDProccess, Btn_BootPrwStartHDProccess, Btn_GloveStartHDProccess, Btn_TrufStartHDProccess}
+        If Buttons(TabControl1.SelectedIndex).Enabled = False Then Return
+        ' Ball is 3 and each later tab one more, up to 7 for turf.
+        Dim [Type] As Integer = TabControl1.SelectedIndex + 2
+        If TabControl1.SelectedIndex = 0 Then
+            [Type] = 0
+            If RdBtn_Face.Checked = True Then [Type] = 1
+            If RdBtn_Hair.Checked = True Then [Type] = 2
+        End If
+        HDProcess.Data.Text = [Type]
+        HDProcess.Show()
+    End Sub
 #End Region
 
 #Region "Help"

@@ -11,6 +11,7 @@ Partial Public Class MainForm
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HDProcessToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuSave_Face = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuSave_Hair = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
@@ -384,7 +385,7 @@ Partial Public Class MainForm
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripMenuItem, Me.ToolStripSeparator1, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolStripMenuItem, Me.HDProcessToolStripMenuItem, Me.ToolStripSeparator1, Me.ExitToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "File"
@@ -397,6 +398,12 @@ Partial Public Class MainForm
         Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
         Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(106, 30)
         Me.SaveToolStripMenuItem.Text = "Save"
+        '
+        'HDProcessToolStripMenuItem
+        '
+        Me.HDProcessToolStripMenuItem.Name = "HDProcessToolStripMenuItem"
+        Me.HDProcessToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
+        Me.HDProcessToolStripMenuItem.Text = "HD With Your Textures"
         '
         'mnuSave_Face
         '

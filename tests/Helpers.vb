@@ -20,6 +20,9 @@ Public Module UI
         T.IsBackground = True
         T.SetApartmentState(ApartmentState.STA)
         T.Start()
+        ' A notice's balloon left open would be closed by the icon's finalizer after the display
+        ' connection is gone, and the run would end in an error: close it on this thread first.
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub(sender, e) Run(Sub() Global.HD_Studio_12.My.MyProject.Forms.MainForm.Notify.Dispose())
         Return T
     End Function
 
