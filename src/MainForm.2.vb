@@ -94,9 +94,9 @@ Partial Public Class MainForm
             List_FaceHair_Panel.SelectedIndex = I
         Next
 
-        ' Returns the preview to the first entry. This assumes Open added at least one item,
-        ' because index 0 on an empty list raises ArgumentOutOfRangeException.
-        List_FaceHair_Panel.SelectedIndex = 0
+        ' Returns the preview to the first entry; a list left empty by a cancelled dialog has
+        ' none.
+        If List_FaceHair_Panel.Items.Count > 0 Then List_FaceHair_Panel.SelectedIndex = 0
     End Sub
 
     Private Sub btn_DisableBump_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DisableBump.Click
@@ -297,7 +297,7 @@ Partial Public Class MainForm
         For I = 0 To List_Ball_Panel.Items.Count - 1
             List_Ball_Panel.SelectedIndex = I
         Next
-        List_Ball_Panel.SelectedIndex = 0
+        If List_Ball_Panel.Items.Count > 0 Then List_Ball_Panel.SelectedIndex = 0
     End Sub
     Private Sub List_Ball_Panel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Ball_Panel.SelectedIndexChanged
         Ball.LoadTexture(Application.StartupPath & "\docs\Temp\Ball\" & "File.Bin" & ".unzlib", List_Ball_Panel.SelectedIndex, TextureBox_2, txt_BallTexture_Width, txt_BallTexture_Height, Ball_Image_Zoom_Slider)
@@ -365,7 +365,7 @@ Partial Public Class MainForm
         For I = 0 To List_Boot_Panel.Items.Count - 1
             List_Boot_Panel.SelectedIndex = I
         Next
-        List_Boot_Panel.SelectedIndex = 0
+        If List_Boot_Panel.Items.Count > 0 Then List_Boot_Panel.SelectedIndex = 0
     End Sub
     Private Sub List_Boot_Panel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Boot_Panel.SelectedIndexChanged
         Boot.LoadTexture(Application.StartupPath & "\docs\Temp\Boot\" & "File.Bin" & ".unzlib", List_Boot_Panel.SelectedIndex, TextureBox_3, txt_BootTexture_Width, txt_BootTexture_Height, Boot_Image_Zoom_Slider)
@@ -429,7 +429,7 @@ Partial Public Class MainForm
         For I = 0 To List_BootPrw_Panel.Items.Count - 1
             List_BootPrw_Panel.SelectedIndex = I
         Next
-        List_BootPrw_Panel.SelectedIndex = 0
+        If List_BootPrw_Panel.Items.Count > 0 Then List_BootPrw_Panel.SelectedIndex = 0
     End Sub
 
     Private Sub List_BootPrw_Panel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_BootPrw_Panel.SelectedIndexChanged

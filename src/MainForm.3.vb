@@ -71,12 +71,12 @@ Partial Public Class MainForm
         lblGloveSaveData.Text = "No"
         Glove.Open(txtGlove_Adress, Btn_GloveStartHDProccess, List_Glove_Panel, Progress)
         ' Selecting each entry in turn fires SelectedIndexChanged, and so Glove.LoadTexture, once
-        ' for every texture before the view returns to the first. This needs Open to have filled
-        ' the list: with no items the loop is skipped and setting index 0 below throws.
+        ' for every texture before the view returns to the first. With no items, as after a
+        ' cancelled dialog, both are skipped.
         For Index As Integer = 0 To List_Glove_Panel.Items.Count - 1
             List_Glove_Panel.SelectedIndex = Index
         Next
-        List_Glove_Panel.SelectedIndex = 0
+        If List_Glove_Panel.Items.Count > 0 Then List_Glove_Panel.SelectedIndex = 0
     End Sub
 
     Private Sub List_Glove_Panel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Glove_Panel.SelectedIndexChanged
@@ -145,11 +145,11 @@ Partial Public Class MainForm
         lblTrufSaveData.Text = "No"
         Truf.Open(txtTruf_Adress, Btn_TrufStartHDProccess, List_Truf_Panel, Progress)
         ' This is the same pass as for gloves, running the SelectedIndexChanged handler once per
-        ' entry. With no items, setting index 0 below throws.
+        ' entry.
         For Index As Integer = 0 To List_Truf_Panel.Items.Count - 1
             List_Truf_Panel.SelectedIndex = Index
         Next
-        List_Truf_Panel.SelectedIndex = 0
+        If List_Truf_Panel.Items.Count > 0 Then List_Truf_Panel.SelectedIndex = 0
     End Sub
 
     Private Sub List_Truf_Panel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List_Truf_Panel.SelectedIndexChanged

@@ -62,6 +62,9 @@ Partial Public Class MainForm
                     MainForm.List_FaceHair_Panel.SelectedIndex = 0
                 End If
             End If
+            ' A cancelled dialog leaves the tab as it was before Open.
+            progress.Style = System.Windows.Forms.ProgressBarStyle.Blocks
+            MainForm.Split_FaceHair_Panel.Enabled = True
         End Function
         ''' <summary>
         ''' This returns the number of listed blocks. Face and Hair choose the layout, and the face

@@ -31,7 +31,7 @@ Partial Public Class MainForm
             progress.Style = ProgressBarStyle.Blocks
             MainForm.Split_BallTexture_Data.Enabled = True
             MainForm.Split_Ball_Panel.Enabled = True
-            MainForm.List_Ball_Panel.SelectedIndex = 0
+            If MainForm.List_Ball_Panel.Items.Count > 0 Then MainForm.List_Ball_Panel.SelectedIndex = 0
         End Function
 
         ''' <summary>
@@ -295,7 +295,7 @@ Partial Public Class MainForm
             progress.Style = ProgressBarStyle.Blocks
             MainForm.Split_BootTexture_Data.Enabled = True
             MainForm.Split_Boot_Panel.Enabled = True
-            MainForm.List_Boot_Panel.SelectedIndex = 0
+            If MainForm.List_Boot_Panel.Items.Count > 0 Then MainForm.List_Boot_Panel.SelectedIndex = 0
         End Function
 
         ''' <summary>

@@ -251,6 +251,9 @@ Partial Public Class MainForm
                 MainForm.Split_BootPrw_Panel.Enabled = True
                 MainForm.List_BootPrw_Panel.SelectedIndex = 0
             End If
+            ' A cancelled dialog leaves the tab as it was before Open.
+            progress.Style = ProgressBarStyle.Blocks
+            MainForm.Split_BootPrw_Panel.Enabled = True
         End Function
         Public Shared Function ReadHeader(ByVal FilePath As String, ByVal DataList As ListBox)
 

@@ -321,6 +321,9 @@ Partial Public Class MainForm
 				MainForm.Split_Glove_Panel.Enabled = True
 				MainForm.List_Glove_Panel.SelectedIndex = 0
 			End If
+			' A cancelled dialog leaves the tab as it was before Open.
+			progress.Style = ProgressBarStyle.Blocks
+			MainForm.Split_Glove_Panel.Enabled = True
 			Return Nothing
 		End Function
 

@@ -187,7 +187,6 @@ Partial Class MainForm
     Public Class Truf
         Public Shared Function Open(ByVal TxtAdress As TextBox, ByVal HDProccess_btn As ToolStripButton, ByVal DataList As ListBox, ByVal progress As ProgressBar)
             Dim TempFile2 As New Scripting.FileSystemObject
-            ' The panel is re-enabled only on the OK path below.
             MainForm.Split_Truf_Panel.Enabled = False
             Dim FileWin As New Winsar_Pes.WinsarPes
             Dim fd As OpenFileDialog = New OpenFileDialog()
@@ -221,6 +220,9 @@ Partial Class MainForm
                 MainForm.Split_Truf_Panel.Enabled = True
                 MainForm.List_Truf_Panel.SelectedIndex = 0
             End If
+            ' A cancelled dialog leaves the tab as it was before Open.
+            progress.Style = ProgressBarStyle.Blocks
+            MainForm.Split_Truf_Panel.Enabled = True
         End Function
         Public Shared Function ReadTexture(ByVal FilePath As String, ByVal TextureBox As PictureBox, ByVal WidthSizeBox As TextBox, ByVal HeightSizeBox As TextBox, ByVal Scroll As TrackBar)
             ' From here on any runtime error is skipped and the next line runs. A failed
