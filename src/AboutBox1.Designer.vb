@@ -78,7 +78,7 @@ Partial Class AboutBox1
         Me.MinimizeBox = False
         Me.Name = "AboutBox1"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -114,7 +114,7 @@ Partial Class WindowSetting
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "WindowSetting"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Window Setting"
         CType(Me.numTrans, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
