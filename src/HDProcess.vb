@@ -36,7 +36,6 @@ Public Class HDProcess
                     MainForm.List_Glove_Panel.SelectedIndex = 1
                     MainForm.List_Glove_Panel.SelectedIndex = 0
                 Case Is = "7"
-                    MainForm.List_Truf_Panel.SelectedIndex = 1
                     MainForm.List_Truf_Panel.SelectedIndex = 0
             End Select
             e.Cancel = False
@@ -425,7 +424,7 @@ Public Class HDProcess
                 Select Case Glove_DataBox.SelectedIndex
                     Case Is = 0
                         txt_Width.Text = "1024"
-                        txt_Height.Text = "512"
+                        txt_Height.Text = "1024"
                     Case Is = 1
                         txt_Width.Text = "512"
                         txt_Height.Text = "512"
@@ -531,7 +530,7 @@ Public Class HDProcess
                 Select Case Glove_DataBox.SelectedIndex
                     Case Is = 0
                         txt_Width.Text = "1024"
-                        txt_Height.Text = "512"
+                        txt_Height.Text = "1024"
                     Case Is = 1
                         txt_Width.Text = "512"
                         txt_Height.Text = "512"
@@ -635,7 +634,7 @@ Public Class HDProcess
                 Select Case Glove_DataBox.SelectedIndex
                     Case Is = 0
                         txt_Width.Text = "1024"
-                        txt_Height.Text = "512"
+                        txt_Height.Text = "1024"
                     Case Is = 1
                         txt_Width.Text = "512"
                         txt_Height.Text = "512"

@@ -21,6 +21,9 @@ Public Class HDProcessTests
                        Assert.True(Process.Visible)
                        Assert.Equal("1", Process.Data.Text)
                        Assert.Equal("1024", Process.txt_Width.Text)
+                       ' Only the face inputs are switched on.
+                       Assert.False(Process.Ball_box.Enabled)
+                       Assert.False(Process.Bump.Enabled)
                        ' A 16 x 16 pick, as the Open button would have copied it, against 1024 x 1024.
                        File.WriteAllBytes(UI.TempPath("Face", "NewTexture.dds"), Samples.Dds(16, 16))
                        Process.TextBox1.Text = "Picked.dds"
@@ -33,6 +36,46 @@ Public Class HDProcessTests
                        Process.btn_Close.PerformClick()
                    End Try
                    Assert.True(Form.TabControl1.Enabled)
+               End Sub)
+    End Sub
+
+    ''' <summary>Opens HDProcess from the File menu on the given tab, as it stands once Open has filled its list.</summary>
+    Private Function OpenProcess(ByVal Form As MainForm, ByVal Tab As Integer, ByVal List As ListBox, ByVal Data As Control, ByVal Start As ToolStripButton) As HDProcess
+        If List.Items.Count = 0 Then List.Items.Add("Data Block - 1")
+        Form.TabControl1.SelectedIndex = Tab
+        Data.Enabled = True
+        Start.Enabled = True
+        Form.HDProcessToolStripMenuItem.PerformClick()
+        Return Global.HD_Studio_12.My.MyProject.Forms.HDProcess
+    End Function
+
+    <Fact>
+    Public Sub TurfClosesWithItsCloseButton()
+        UI.Run(Sub()
+                   Dim Form = UI.Main()
+                   Dim Process = OpenProcess(Form, 5, Form.List_Truf_Panel, Form.Split_TrufTexture_Data, Form.Btn_TrufStartHDProccess)
+                   Assert.Equal("7", Process.Data.Text)
+                   Assert.False(Form.TabControl1.Enabled)
+                   Process.btn_Close.PerformClick()
+                   Assert.False(Process.Visible)
+                   Assert.True(Form.TabControl1.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GloveRadiosKeepTheGloveSize()
+        UI.Run(Sub()
+                   Dim Form = UI.Main()
+                   Dim Process = OpenProcess(Form, 4, Form.List_Glove_Panel, Form.Split_GloveTexture_Data, Form.Btn_GloveStartHDProccess)
+                   Try
+                       Assert.Equal("6", Process.Data.Text)
+                       For Each Radio In {Process.Bump_Set_Show, Process.HTexture_Set_Show, Process.Texture_Set_Show}
+                           Radio.Checked = True
+                           Assert.Equal("1024 x 1024", Process.txt_Width.Text & " x " & Process.txt_Height.Text)
+                       Next
+                   Finally
+                       Process.btn_Close.PerformClick()
+                   End Try
                End Sub)
     End Sub
 End Class

@@ -10,9 +10,12 @@ Imports HD_Studio_12
 Public Module UI
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+    ''' <summary>An exception a window's event raised, which Windows Forms would show in a dialog.</summary>
+    Private Thrown As Exception
 
     Private Function StartWorker() As Thread
         Dim T As New Thread(Sub()
+                                AddHandler Application.ThreadException, Sub(sender, e) Thrown = e.Exception
                                 For Each Item In Work.GetConsumingEnumerable()
                                     Item()
                                 Next
@@ -31,7 +34,9 @@ Public Module UI
         Using Done As New ManualResetEventSlim()
             Work.Add(Sub()
                          Try
+                             Thrown = Nothing
                              Body()
+                             If Thrown IsNot Nothing Then Throw Thrown
                          Catch ex As Exception
                              Failure = ex
                          Finally
