@@ -39,9 +39,8 @@ Public Class HDProcessTests
                End Sub)
     End Sub
 
-    ''' <summary>Opens HDProcess from the File menu on the given tab, as it stands once Open has filled its list.</summary>
-    Private Function OpenProcess(ByVal Form As MainForm, ByVal Tab As Integer, ByVal List As ListBox, ByVal Data As Control, ByVal Start As ToolStripButton) As HDProcess
-        If List.Items.Count = 0 Then List.Items.Add("Data Block - 1")
+    ''' <summary>Opens HDProcess from the File menu on the given tab, once its list is filled, with what Open enables.</summary>
+    Private Function OpenProcess(ByVal Form As MainForm, ByVal Tab As Integer, ByVal Data As Control, ByVal Start As ToolStripButton) As HDProcess
         Form.TabControl1.SelectedIndex = Tab
         Data.Enabled = True
         Start.Enabled = True
@@ -53,7 +52,10 @@ Public Class HDProcessTests
     Public Sub TurfClosesWithItsCloseButton()
         UI.Run(Sub()
                    Dim Form = UI.Main()
-                   Dim Process = OpenProcess(Form, 5, Form.List_Truf_Panel, Form.Split_TrufTexture_Data, Form.Btn_TrufStartHDProccess)
+                   ' As Truf.Open lists a turf file: one entry.
+                   Form.List_Truf_Panel.Items.Clear()
+                   Form.List_Truf_Panel.Items.Add("Data Block - 1")
+                   Dim Process = OpenProcess(Form, 5, Form.Split_TrufTexture_Data, Form.Btn_TrufStartHDProccess)
                    Assert.Equal("7", Process.Data.Text)
                    Assert.False(Form.TabControl1.Enabled)
                    Process.btn_Close.PerformClick()
@@ -66,7 +68,11 @@ Public Class HDProcessTests
     Public Sub GloveRadiosKeepTheGloveSize()
         UI.Run(Sub()
                    Dim Form = UI.Main()
-                   Dim Process = OpenProcess(Form, 4, Form.List_Glove_Panel, Form.Split_GloveTexture_Data, Form.Btn_GloveStartHDProccess)
+                   MainForm.Manager.GenrateFolder(UI.TempPath("Glove"))
+                   Dim Unzlib = UI.TempPath("Glove", "File.Bin.unzlib")
+                   File.WriteAllBytes(Unzlib, Samples.Blocks(8, 3, Samples.Dds(4, 4), Samples.Dds(4, 4), Samples.Dds(4, 4)))
+                   MainForm.Glove.ReadHeader(Unzlib, Form.List_Glove_Panel)
+                   Dim Process = OpenProcess(Form, 4, Form.Split_GloveTexture_Data, Form.Btn_GloveStartHDProccess)
                    Try
                        Assert.Equal("6", Process.Data.Text)
                        For Each Radio In {Process.Bump_Set_Show, Process.HTexture_Set_Show, Process.Texture_Set_Show}
