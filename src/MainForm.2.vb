@@ -9,6 +9,10 @@ Partial Public Class MainForm
     ''' folders are created before ReadSetting runs.
     ''' </summary>
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again when a ShowInTaskbar change rebuilds the window; the start runs once.
+        Static Started As Boolean
+        If Started Then Return
+        Started = True
         Shell("cmd.exe /RegSvr32 Galteto_Pes.dll", AppWinStyle.MinimizedFocus)
         Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
         Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")

@@ -21,14 +21,22 @@ Public Class WindowSettingTests
         UI.Run(Sub()
                    Dim Form = UI.Main()
                    Try
+                       ' An open tab's unpacked file, which a new window handle must not empty away.
+                       Dim Kept = UI.TempPath("Ball", "File.Bin")
+                       File.WriteAllBytes(Kept, New Byte(15) {})
                        Dim Setting As New WindowSetting()
                        Setting.Show()
                        Setting.chkSizable.Checked = True
                        Setting.chkTopMost.Checked = False
                        Setting.chkMaximized.Checked = False
+                       Setting.chkShowInTaskbar.Checked = False
                        Setting.numTrans.Value = 80
                        Setting.btnSave.PerformClick()
-                       Assert.Equal("[Sizable]1[ControlBox]1[Minimized]1[Maximized]0[TopMost]0[ShowInTaskbar]1[Trans]080", File.ReadAllText(Application.StartupPath & "\Setting.sys"))
+                       ' Mono rebuilds the window, and raises Load, from the message queue.
+                       Application.DoEvents()
+                       Assert.True(File.Exists(Kept))
+                       Assert.False(Form.ShowInTaskbar)
+                       Assert.Equal("[Sizable]1[ControlBox]1[Minimized]1[Maximized]0[TopMost]0[ShowInTaskbar]0[Trans]080", File.ReadAllText(Application.StartupPath & "\Setting.sys"))
                        Assert.Equal(FormBorderStyle.Sizable, Form.FormBorderStyle)
                        Assert.False(Form.TopMost)
                        Assert.False(Form.MaximizeBox)
