@@ -10,13 +10,8 @@ Public Class HDProcessTests
                    Dim Data = Samples.Blocks(32, 3, Samples.Dds(8, 8))
                    File.WriteAllBytes(Unzlib, Data)
                    MainForm.Face_Hair.ReadHeader(Unzlib, Form.List_FaceHair_Panel)
-                   Form.TabControl1.SelectedIndex = 0
                    Form.RdBtn_Face.Checked = True
-                   ' What Open enables once a file is open.
-                   Form.Split_FaceTexture_Data.Enabled = True
-                   Form.Btn_FaceStartHDProccess.Enabled = True
-                   Form.HDProcessToolStripMenuItem.PerformClick()
-                   Dim Process = Global.HD_Studio_12.My.MyProject.Forms.HDProcess
+                   Dim Process = OpenProcess(Form, 0, Form.Split_FaceTexture_Data, Form.Btn_FaceStartHDProccess)
                    Try
                        Assert.True(Process.Visible)
                        Assert.Equal("1", Process.Data.Text)
