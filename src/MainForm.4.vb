@@ -305,13 +305,13 @@ Partial Public Class MainForm
 
                 ' Four fixed 8-byte values are appended in this order after the data and must stay
                 ' byte-for-byte the same.
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(6218166361497620310L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(6872032672382146635L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(5426335332861301582L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(4340159772215823198L))
                 bw.Close()
             End If
@@ -383,13 +383,13 @@ Partial Public Class MainForm
                         bw.Write(BufferInfo2)
                 End Select
 
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(6218166361497620310L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(6872032672382146635L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(5426335332861301582L))
-                bw.BaseStream.Seek(FileLen(OutputFilePath), SeekOrigin.Begin)
+                bw.BaseStream.Seek(0, SeekOrigin.End)
                 bw.Write(Convert.ToInt64(4340159772215823198L))
                 bw.Close()
             End If

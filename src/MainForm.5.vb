@@ -254,13 +254,13 @@ Partial Public Class MainForm
                     HDHeaderWriter.Write(Size1)
             End Select
 
-            HDHeaderWriter.BaseStream.Seek(FileLen(HD_File), SeekOrigin.Begin)
+            HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
             HDHeaderWriter.Write(Convert.ToInt64(6218166361497620310L))
-            HDHeaderWriter.BaseStream.Seek(FileLen(HD_File), SeekOrigin.Begin)
+            HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
             HDHeaderWriter.Write(Convert.ToInt64(6872032672382146635L))
-            HDHeaderWriter.BaseStream.Seek(FileLen(HD_File), SeekOrigin.Begin)
+            HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
             HDHeaderWriter.Write(Convert.ToInt64(5426335332861301582L))
-            HDHeaderWriter.BaseStream.Seek(FileLen(HD_File), SeekOrigin.Begin)
+            HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
             HDHeaderWriter.Write(Convert.ToInt64(4340159772215823198L))
             HDHeaderWriter.Close()
 

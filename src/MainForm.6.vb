@@ -191,16 +191,16 @@ Partial Public Class MainForm
 
             ' The four fixed values are appended after the current end of the temporary file, in
             ' this order.
-            BinWriter.BaseStream.Seek(FileLen(TempBinPath), SeekOrigin.Begin)
+            BinWriter.BaseStream.Seek(0, SeekOrigin.End)
             BinWriter.Write(Convert.ToInt64(6218166361497620310))
 
-            BinWriter.BaseStream.Seek(FileLen(TempBinPath), SeekOrigin.Begin)
+            BinWriter.BaseStream.Seek(0, SeekOrigin.End)
             BinWriter.Write(Convert.ToInt64(6872032672382146635))
 
-            BinWriter.BaseStream.Seek(FileLen(TempBinPath), SeekOrigin.Begin)
+            BinWriter.BaseStream.Seek(0, SeekOrigin.End)
             BinWriter.Write(Convert.ToInt64(5426335332861301582))
 
-            BinWriter.BaseStream.Seek(FileLen(TempBinPath), SeekOrigin.Begin)
+            BinWriter.BaseStream.Seek(0, SeekOrigin.End)
             BinWriter.Write(Convert.ToInt64(4340159772215823198))
 
             ' The writer must be closed before the temporary file is read back. The source file is

@@ -272,13 +272,13 @@ Partial Public Class MainForm
 			End Select
 			' Four fixed 8-byte values, 32 bytes in all, are written after the sections; keep
 			' their values and order as they stand.
-			w.BaseStream.Seek(FileLen(NewFile), SeekOrigin.Begin)
+			w.BaseStream.Seek(0, SeekOrigin.End)
 			w.Write(CLng(6218166361497620310))
-			w.BaseStream.Seek(FileLen(NewFile), SeekOrigin.Begin)
+			w.BaseStream.Seek(0, SeekOrigin.End)
 			w.Write(CLng(6872032672382146635))
-			w.BaseStream.Seek(FileLen(NewFile), SeekOrigin.Begin)
+			w.BaseStream.Seek(0, SeekOrigin.End)
 			w.Write(CLng(5426335332861301582))
-			w.BaseStream.Seek(FileLen(NewFile), SeekOrigin.Begin)
+			w.BaseStream.Seek(0, SeekOrigin.End)
 			w.Write(CLng(4340159772215823198))
 			w.Close()
 			' The source is overwritten only after the new file is complete and closed, so a

@@ -165,13 +165,13 @@ Partial Class MainForm
             End Select
             ' Writes a fixed trailer of four 64-bit values, 32 bytes in all, after the rebuilt
             ' content.
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(6218166361497620310))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(6872032672382146635))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(5426335332861301582))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(4340159772215823198))
             DataWriter.Close()
             ' The writer has to be closed before the temp file is read back. The result replaces
@@ -294,13 +294,13 @@ Partial Class MainForm
             ' The texture must start at byte 64, matching what ReadTexture skips.
             DataWriter.BaseStream.Seek(DataObject.Length, SeekOrigin.Begin)
             DataWriter.Write(HDMap)
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(6218166361497620310))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(6872032672382146635))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(5426335332861301582))
-            DataWriter.BaseStream.Seek(FileLen(TempFile), SeekOrigin.Begin)
+            DataWriter.BaseStream.Seek(0, SeekOrigin.End)
             DataWriter.Write(CLng(4340159772215823198))
             DataWriter.Close()
             Dim bytestoReopen = File.ReadAllBytes(TempFile)
