@@ -107,6 +107,7 @@ Partial Public Class MainForm
                 br.Close()
                 DataList.Items.Clear()
                 DataList.Items.Add("Data Block - " & RealHeaderCount)
+                Return RealHeaderCount
             End If
         End Function
         ''' <summary>
@@ -250,9 +251,10 @@ Partial Public Class MainForm
                     ' 0x100000-byte texture and an old block 1 offset of 0x9000 give 0x101010 -
                     ' 0x9000 = 0xF8010, which is added to each later offset.
                     SizeDif = (Header_info.Length + HDBuffer_1.Length) - NewBufferLen
-                    ' Only the first Count slots are rewritten, where Count is the number of
-                    ' entries whose third field was nonzero.
-                    For i = 0 To Count - 1
+                    ' Each start read above is rewritten in the slot it came from; an empty slot
+                    ' stays empty.
+                    For i = 0 To 4
+                        If DataPoints(i) = 0 Then Continue For
                         bw.BaseStream.Seek(44 + (i * 12), SeekOrigin.Begin)
                         bw.Write(Convert.ToInt32(DataPoints(i) + SizeDif))
                     Next
@@ -438,7 +440,18 @@ Partial Public Class MainForm
                 bw.Write(Header_1)
                 bw.BaseStream.Seek(Header_1.Length, SeekOrigin.Begin)
                 bw.Write(Header_2)
-                ' The whole 12-byte entry is zeroed, which makes ReadHeader skip it because its
+                ' Each later entry moves up one slot, its start back by the bytes cut out, so the
+                ' table keeps no gap and list positions still match slots.
+                Dim Entry As Integer
+                For i As Integer = BumpIndex To ImageCount - 4
+                    Entry = BitConverter.ToInt32(Header_1, 44 + (i * 12))
+                    If Entry <> 0 Then Entry -= Bump2Buffer - BumpBuffer
+                    bw.BaseStream.Seek(32 + (i * 12), SeekOrigin.Begin)
+                    bw.Write(Entry)
+                    bw.Write(Header_1, 48 + (i * 12), 8)
+                    BumpIndex = i + 1
+                Next
+                ' The last entry, now empty, is zeroed, which makes ReadHeader skip it because its
                 ' offset reads as zero.
                 bw.BaseStream.Seek(32 + ((BumpIndex * 12)), SeekOrigin.Begin)
                 bw.Write(Convert.ToInt32(&H0))

@@ -129,8 +129,8 @@ Partial Class MainForm
             ''' four-character compression code, e.g. "DDS - DXT5".
             ''' </summary>
             Public Shared Function TextureType(ByVal Path As String, ByVal TxtType As TextBox)
-                ' FileMode.Open throws if the file does not exist.
-                Dim ZhrDDSHeader As System.IO.BinaryReader = New System.IO.BinaryReader(System.IO.File.Open(Path, System.IO.FileMode.Open))
+                ' OpenRead throws if the file does not exist; it reads beside other readers.
+                Dim ZhrDDSHeader As System.IO.BinaryReader = New System.IO.BinaryReader(System.IO.File.OpenRead(Path))
                 ' A file shorter than three bytes yields fewer characters, which never equal
                 ' "DDS".
                 TxtType.Text = System.Text.Encoding.UTF8.GetString(ZhrDDSHeader.ReadBytes(3))

@@ -25,6 +25,12 @@ Public Class EditTests
                    Dim Box As New TextBox()
                    MainForm.Manager.Texture.TextureType(Path, Box)
                    Assert.Equal("BMP", Box.Text)
+                   ' A texture another program holds open for reading still shows its type.
+                   File.WriteAllBytes(Path, Samples.Dds(4, 4))
+                   Using Held = File.OpenRead(Path)
+                       MainForm.Manager.Texture.TextureType(Path, Box)
+                   End Using
+                   Assert.Equal("DDS - DXT5", Box.Text)
                End Sub)
     End Sub
 
@@ -41,6 +47,19 @@ Public Class EditTests
                    Assert.Equal(3, Result(0))
                    Assert.Equal(New Byte(11) {}, Result.Skip(44).Take(12).ToArray())
                    Assert.Equal(Data.Skip(1).Take(43).ToArray(), Result.Skip(1).Take(43).ToArray())
+                   ' A middle block: the next entry moves up into its slot, its start back by the
+                   ' bytes cut out, and the list still reaches it.
+                   Data = Samples.Blocks(32, 5, Samples.Dds(8, 8), Samples.Dds(4, 4), Samples.Dds(4, 8))
+                   File.WriteAllBytes(Path, Data)
+                   MainForm.Face_Hair.DisableBump(Path, 1, 1)
+                   Result = File.ReadAllBytes(Path)
+                   Dim Cut = BitConverter.ToInt32(Data, 56) - Start1
+                   Assert.Equal(4, Result(0))
+                   Assert.Equal(BitConverter.ToInt32(Data, 56) - Cut, BitConverter.ToInt32(Result, 44))
+                   Assert.Equal(Data.Skip(60).Take(8).ToArray(), Result.Skip(48).Take(8).ToArray())
+                   Assert.Equal(New Byte(11) {}, Result.Skip(56).Take(12).ToArray())
+                   Assert.Equal(Data.Skip(BitConverter.ToInt32(Data, 56)).ToArray(), Result.Skip(BitConverter.ToInt32(Result, 44)).ToArray())
+                   Assert.Equal(2, MainForm.Face_Hair.ReadHeader(Path, New ListBox()))
                End Sub)
     End Sub
 

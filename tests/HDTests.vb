@@ -76,6 +76,12 @@ Public Class HDTests
                    Assert.Equal(Old.Skip(Int(Old, 44)).ToArray(), Result.Skip(Int(Result, 44)).Take(Old.Length - Int(Old, 44)).ToArray())
                    Assert.Equal(Int(Result, 44) + Old.Length - Int(Old, 44) + 32, Result.Length)
                    AssertTrailer(Result)
+                   ' After the last block is disabled its slot stays empty.
+                   File.WriteAllBytes(Paths(0), Old)
+                   MainForm.Face_Hair.DisableBump(Paths(0), 2, 1)
+                   MainForm.Face_Hair.HD(Paths(0), Paths(1), 1, List(2), True, False)
+                   Result = File.ReadAllBytes(Paths(0))
+                   Assert.Equal({128, Int(Old, 44) + Shift, 0}, {Int(Result, 32), Int(Result, 44), Int(Result, 56)})
                End Sub)
     End Sub
 
