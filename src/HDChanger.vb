@@ -102,7 +102,7 @@ Public Class HDChanger
 
     ''' <summary>
     ''' ControlBox is off, and closing is refused until closeF is set by the Close button or a
-    ''' successful save. closeF is Shared, so once True it stays True for later instances.
+    ''' successful save. closeF is Shared and stays True after a close; Start clears it again.
     ''' </summary>
     Private Sub HDChanger_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If closeF = True Then
@@ -113,8 +113,9 @@ Public Class HDChanger
     End Sub
 
     Private Sub Btn_StartHDProccess_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_StartHDProccess.Click
-        ' From here on, only a successful save closes the form.
+        ' From here on, only a successful save closes the form, whatever an earlier opening set.
         btn_Close.Enabled = False
+        closeF = False
         Dim Comp As String = Data.Text
 
         Select Case Comp
@@ -269,6 +270,8 @@ Public Class HDChanger
         ngaco = New Bitmap(tempBit, Height, Width)
         ' and save This As Temp PNG
         ngaco.Save(Application.StartupPath & "\docs\Temp\Temp.png")
+        ngaco.Dispose()
+        tempBit.Dispose()
 
         'Edit The Temp File
         ' Load the image.

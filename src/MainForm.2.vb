@@ -13,7 +13,7 @@ Partial Public Class MainForm
         Static Started As Boolean
         If Started Then Return
         Started = True
-        Shell("cmd.exe /RegSvr32 Galteto_Pes.dll", AppWinStyle.MinimizedFocus)
+        Shell("cmd.exe /C RegSvr32 Galteto_Pes.dll", AppWinStyle.MinimizedFocus)
         Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
         Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")
         Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Ball")
@@ -58,8 +58,8 @@ Partial Public Class MainForm
             Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Truf")
             ' End stops the process without raising FormClosing or FormClosed. That is why this
             ' handler repeats the cleanup those handlers do and does not ask the quit question a
-            ' second time.
-            Notify.Icon.Dispose()
+            ' second time. Disposing the icon takes it off the tray before End.
+            Notify.Dispose()
             End
         End If
     End Sub

@@ -180,9 +180,9 @@ Partial Public Class MainForm
             i8 = Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length
             '----------------
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.Begin)
-            ' ReadHeader scans count − 1 table entries, so storing the list count plus one lets a
-            ' re-read list show the same blocks. Convert.ToByte throws if the result is above 255.
-            HDHeaderWriter.Write(Convert.ToByte(DataList.Items.Count + 1))
+            ' ReadHeader scans count − 1 table entries, so storing the list count, at most the three
+            ' blocks written, plus one lets a re-read list show the same blocks.
+            HDHeaderWriter.Write(Convert.ToByte(Math.Min(DataList.Items.Count, 3) + 1))
 
             ' The sizes come only from SizeIndex, not from the lengths of the texture files read
             ' above. Any other SizeIndex leaves the copied size fields unchanged. In every case
@@ -355,11 +355,7 @@ Partial Public Class MainForm
 
             If WidthSizeBox.Text = "1024" And HeightSizeBox.Text = "1024" Then
                 Scroll.Value = -2
-            Else
-                Scroll.Value = 0
-            End If
-
-            If WidthSizeBox.Text = "1024" And HeightSizeBox.Text = "512" Then
+            ElseIf WidthSizeBox.Text = "1024" And HeightSizeBox.Text = "512" Then
                 Scroll.Value = -1
             Else
                 Scroll.Value = 0

@@ -80,9 +80,8 @@ Partial Class MainForm
             PostionData3 = DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length
             'Clear File
             DataWriter.BaseStream.Seek(0, SeekOrigin.Begin)
-            ' Only byte 0 is overwritten, with the entry count. Convert.ToByte throws an
-            ' OverflowException when the count is above 255.
-            DataWriter.Write(Convert.ToByte(DataList.Items.Count))
+            ' Only byte 0 is overwritten, with the entry count, at most the three blocks written.
+            DataWriter.Write(Convert.ToByte(Math.Min(DataList.Items.Count, 3)))
             ' Clear Character
             Select Case SizeIndex
                 Case 0
