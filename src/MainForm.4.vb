@@ -184,7 +184,6 @@ Partial Public Class MainForm
             Dim HDBuffer_1() As Byte
             Dim Header_info() As Byte
             Dim OldHeaer_Info() As Byte
-            Dim Count As Integer
             Dim OldBufferLen As Integer
             Dim NewBufferLen As Integer
             Dim LastPartLen As Boolean
@@ -224,13 +223,11 @@ Partial Public Class MainForm
                 ' The Int32 at 40 + i*12 is the third field of entry i. When it is nonzero, the
                 ' next Int32 (44 + i*12) is the offset of entry i + 1, which is kept in
                 ' DataPoints(i).
-                Count = 0
                 For i = 0 To 4
                     DataPos = (44 + (i * 12))
                     br.BaseStream.Seek(DataPos - 4, SeekOrigin.Begin)
                     PosCheck = br.ReadInt32
                     If PosCheck <> 0 Then
-                        Count += 1
                         DataPoints(i) = br.ReadInt32
                         SizeDif = DataPoints(i)
                     End If
@@ -449,8 +446,8 @@ Partial Public Class MainForm
                     bw.BaseStream.Seek(32 + (i * 12), SeekOrigin.Begin)
                     bw.Write(Entry)
                     bw.Write(Header_1, 48 + (i * 12), 8)
-                    BumpIndex = i + 1
                 Next
+                BumpIndex = Math.Max(BumpIndex, ImageCount - 3)
                 ' The last entry, now empty, is zeroed, which makes ReadHeader skip it because its
                 ' offset reads as zero.
                 bw.BaseStream.Seek(32 + ((BumpIndex * 12)), SeekOrigin.Begin)
