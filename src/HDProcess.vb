@@ -1,5 +1,4 @@
 Public Class HDProcess
-    Dim t As Integer
     ''' <summary>
     ''' This is the gate for FormClosing. It stays False until the Close button is pressed or a save
     ''' succeeds, so every other close request is cancelled.

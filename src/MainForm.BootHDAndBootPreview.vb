@@ -1,9 +1,5 @@
-Imports System.Drawing.Drawing2D
 Imports System.Threading
-Imports System.Media
 Imports System.IO
-Imports System.Security.Cryptography
-Imports Tao.DevIl
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
@@ -272,8 +268,7 @@ Partial Public Class MainForm
             For i As Integer = 0 To TexturesNum - 1 - 1
                 BinReader.BaseStream.Seek(8 + (i * 12), SeekOrigin.Begin)
                 Temp = BinReader.ReadInt32
-                If Temp = 0 Then
-                Else
+                If Temp <> 0 Then
                     Count = Count + 1
                     DataList.Items.Add("Data Block - " & Count)
                 End If
@@ -286,8 +281,7 @@ Partial Public Class MainForm
         Public Shared Function LoadTexture(ByVal FilePath As String, ByVal Index As Integer, ByVal TextureBox As PictureBox, WidthSizeBox As TextBox, HeightSizeBox As TextBox, Scroll As TrackBar)
             ' With Resume Next, any failure below, such as a missing file or a bad image, is
             ' skipped silently and the function still returns.
-            On Error GoTo 0
-0:          On Error Resume Next
+            On Error Resume Next
             Scroll.Value = 0
             Dim Winsar_Dll As New Winsar_Pes.WinsarPes
             Dim Fs As New Scripting.FileSystemObject
@@ -346,8 +340,6 @@ Partial Public Class MainForm
             Else
                 Scroll.Value = 0
             End If
-            Exit Function
-1:
         End Function
     End Class
 End Class

@@ -1,12 +1,8 @@
 Option Strict Off
 Option Explicit On
-Imports System.IO
-Imports HD_Studio_12.MainForm.Face_Hair
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Partial Public Class Face_Hair
-    End Class
 #Region "BootPrw"
 #Region "File_Editing_Buttoms"
     Private Sub BootPrw_Image_Zoom_Slider_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BootPrw_Image_Zoom_Slider.ValueChanged

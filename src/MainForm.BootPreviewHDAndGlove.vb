@@ -348,8 +348,7 @@ Partial Public Class MainForm
 				StartPosition = r.ReadInt32
 				' A zero start marks an empty slot; it is skipped, so list numbering counts only
 				' used slots and can differ from the table index when an empty slot comes first.
-				If StartPosition = 0 Then
-				Else
+				If StartPosition <> 0 Then
 					Index = Index + 1
 					DataList.Items.Add("Data Block - " & Index)
 				End If
@@ -359,7 +358,6 @@ Partial Public Class MainForm
 		End Function
 
 		Public Shared Function LoadTexture(ByVal FilePath As String, ByVal Index As Integer, ByVal TextureBox As PictureBox, ByVal WidthSizeBox As TextBox, ByVal HeightSizeBox As TextBox, ByVal Scroll As TrackBar)
-			On Error GoTo 0
 			Dim r As System.IO.BinaryReader
 			Dim Bitsin As System.Drawing.Bitmap
 			Dim FileData As Byte()
@@ -404,7 +402,6 @@ Partial Public Class MainForm
 			Else
 				Scroll.Value = 0
 			End If
-			Exit Function
 		End Function
 	End Class
 End Class

@@ -1,7 +1,4 @@
-Imports System
 Imports System.IO
-Imports System.Drawing.Imaging
-Imports System.Runtime.InteropServices
 Imports System.Threading
 
 Partial Public Class MainForm
@@ -503,9 +500,6 @@ Partial Public Class MainForm
                 Return "Much"
             End If
         End Function
-    End Class
-    Partial Public Class Ball
-
     End Class
 
 End Class

@@ -1,10 +1,4 @@
-Imports System.Runtime.InteropServices
-Imports System
-Imports System.Drawing
-Imports Tao.DevIl
 Imports System.IO
-Imports System.IO.Compression
-Imports System.Security.Cryptography
 
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
@@ -227,7 +221,6 @@ Partial Class MainForm
             ' From here on any runtime error is skipped and the next line runs. A failed
             ' conversion or bitmap load leaves the boxes with cleared or old values, and nothing
             ' is reported.
-            On Error GoTo 0
             On Error Resume Next
             Dim TempFile2 As New Scripting.FileSystemObject
             Scroll.Value = 0
@@ -443,8 +436,6 @@ Partial Class MainForm
                 End If
             End If
         End Function
-        Partial Public Class Texture
-        End Class
     End Class
 
 End Class
