@@ -155,7 +155,7 @@ Partial Public Class MainForm
             HDHeaderWriter.Write(ColorTexture)
             ' Block 0 still starts right after Info, so its offset stays i1.
             HDHeaderWriter.BaseStream.Seek(20, SeekOrigin.Begin)
-            HDHeaderWriter.Write(Convert.ToInt32(i1))
+            HDHeaderWriter.Write(i1)
             '----------------
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length, SeekOrigin.Begin)
             HDHeaderWriter.Write(ColorHeader)
@@ -167,7 +167,7 @@ Partial Public Class MainForm
             ' a 64-byte Info and a 1048704-byte colour texture put block 1 at 64 + 16 + 1048704 =
             ' 1048784. i2 and i8 are updated so the block header size fields below land inside the
             ' new blocks.
-            HDHeaderWriter.Write(Convert.ToInt32(Info.Length + NewHeader.Length + ColorTexture.Length))
+            HDHeaderWriter.Write(Info.Length + NewHeader.Length + ColorTexture.Length)
             i2 = Info.Length + NewHeader.Length + ColorTexture.Length
             '----------------
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length + 16 + BumpTexture.Length, SeekOrigin.Begin)
@@ -176,7 +176,7 @@ Partial Public Class MainForm
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length + 16 + BumpTexture.Length + 16, SeekOrigin.Begin)
             HDHeaderWriter.Write(HighTexture)
             HDHeaderWriter.BaseStream.Seek(44, SeekOrigin.Begin)
-            HDHeaderWriter.Write(Convert.ToInt32(Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length))
+            HDHeaderWriter.Write(Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length)
             i8 = Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length
             '----------------
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.Begin)
@@ -255,13 +255,13 @@ Partial Public Class MainForm
             End Select
 
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
-            HDHeaderWriter.Write(Convert.ToInt64(6218166361497620310L))
+            HDHeaderWriter.Write(6218166361497620310L)
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
-            HDHeaderWriter.Write(Convert.ToInt64(6872032672382146635L))
+            HDHeaderWriter.Write(6872032672382146635L)
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
-            HDHeaderWriter.Write(Convert.ToInt64(5426335332861301582L))
+            HDHeaderWriter.Write(5426335332861301582L)
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
-            HDHeaderWriter.Write(Convert.ToInt64(4340159772215823198L))
+            HDHeaderWriter.Write(4340159772215823198L)
             HDHeaderWriter.Close()
 
             Dim HD_Data() As Byte = File.ReadAllBytes(HD_File)

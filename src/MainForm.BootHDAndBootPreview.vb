@@ -68,7 +68,7 @@ Partial Public Class MainForm
             ' With a 256-byte top, 1000-byte colour, 500-byte normal map and 300-byte extra
             ' texture, offset 20 gets 1272, offset 32 gets 1788 and offset 44 gets 2120.
             BinWriter.BaseStream.Seek(20, SeekOrigin.Begin)
-            BinWriter.Write(Convert.ToInt32(TopOfFile.Length + Data.Length + HdTextureBytes.Length))
+            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length)
             ' The local copies are updated so that the size patch below writes into the moved
             ' block headers, not the old ones. DataAddress keeps its value because the top section
             ' ends exactly there.
@@ -82,7 +82,7 @@ Partial Public Class MainForm
             BinWriter.Write(EmptyDataBytes)
 
             BinWriter.BaseStream.Seek(32, SeekOrigin.Begin)
-            BinWriter.Write(Convert.ToInt32(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length))
+            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length)
             ThirdtAddress = TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length
 
             ' Seeking 16 bytes past the end of the extra texture leaves a gap, and the tail goes
@@ -92,7 +92,7 @@ Partial Public Class MainForm
             BinWriter.Write(EndOfFile)
 
             BinWriter.BaseStream.Seek(44, SeekOrigin.Begin)
-            BinWriter.Write(Convert.ToInt32(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length + ThirdtPart.Length + EmptyDataBytes.Length + 16))
+            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length + ThirdtPart.Length + EmptyDataBytes.Length + 16)
 
             BinWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Byte 0 is the count that ReadHeader reads, and it reads one table entry fewer than
@@ -188,16 +188,16 @@ Partial Public Class MainForm
             ' The four fixed values are appended after the current end of the temporary file, in
             ' this order.
             BinWriter.BaseStream.Seek(0, SeekOrigin.End)
-            BinWriter.Write(Convert.ToInt64(6218166361497620310))
+            BinWriter.Write(6218166361497620310)
 
             BinWriter.BaseStream.Seek(0, SeekOrigin.End)
-            BinWriter.Write(Convert.ToInt64(6872032672382146635))
+            BinWriter.Write(6872032672382146635)
 
             BinWriter.BaseStream.Seek(0, SeekOrigin.End)
-            BinWriter.Write(Convert.ToInt64(5426335332861301582))
+            BinWriter.Write(5426335332861301582)
 
             BinWriter.BaseStream.Seek(0, SeekOrigin.End)
-            BinWriter.Write(Convert.ToInt64(4340159772215823198))
+            BinWriter.Write(4340159772215823198)
 
             ' The writer must be closed before the temporary file is read back. The source file is
             ' overwritten only after the whole rebuild has succeeded.

@@ -87,7 +87,7 @@ Partial Public Class MainForm
 			' New start = header + block header + new data, e.g. 96 + 16 + 100 = 212; the local
 			' copy is updated because the size fields below are written relative to the new
 			' starts.
-			w.Write(Convert.ToInt32(Test.Length + t.Length + tds.Length))
+			w.Write(Test.Length + t.Length + tds.Length)
 			Texturing_Start = (Test.Length + t.Length + tds.Length)
 			''
 			w.BaseStream.Seek(Test.Length + 16 + tds.Length + 16 + bds.Length, SeekOrigin.Begin)
@@ -98,7 +98,7 @@ Partial Public Class MainForm
 			w.Write(b)
 			''
 			w.BaseStream.Seek(32, SeekOrigin.Begin) ''update Bumping_Start
-			w.Write(Convert.ToInt32(Test.Length + t.Length + tds.Length + x.Length + bds.Length))
+			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length)
 			Bumping_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length)
 			''
 			Dim Tds_CoreStartHeader As Long = Test.Length + 16 + tds.Length + 16 + bds.Length + 16 + b.Length + 16
@@ -110,7 +110,7 @@ Partial Public Class MainForm
 			w.Write(TdsCore)
 			''
 			w.BaseStream.Seek(44, SeekOrigin.Begin) ''update Loading Start
-			w.Write(Convert.ToInt32(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length))
+			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length)
 			Loading_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length)
 			''
 			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length, SeekOrigin.Begin)
@@ -121,7 +121,7 @@ Partial Public Class MainForm
 			w.Write(bd_)
 			''
 			w.BaseStream.Seek(56, SeekOrigin.Begin) ''update TextureDiffuse_Start
-			w.Write(Convert.ToInt32(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + 16))
+			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + 16)
 			TextureDiffuse_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + 16)
 			''
 			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length + 16 + bd_.Length, SeekOrigin.Begin)
@@ -139,7 +139,7 @@ Partial Public Class MainForm
 			w.Write(DecMaxUsedBlock)
 			''
 			w.BaseStream.Seek(80, SeekOrigin.Begin)
-			w.Write(Convert.ToInt32(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + bd.Length + b_.Length + 16))
+			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + bd.Length + b_.Length + 16)
 			''
 			w.BaseStream.Seek(0, SeekOrigin.Begin)
 			' Byte 0 holds the entry count that ReadHeader loops over; a list of 255 or more items
@@ -273,13 +273,13 @@ Partial Public Class MainForm
 			' Four fixed 8-byte values, 32 bytes in all, are written after the sections; keep
 			' their values and order as they stand.
 			w.BaseStream.Seek(0, SeekOrigin.End)
-			w.Write(CLng(6218166361497620310))
+			w.Write(6218166361497620310)
 			w.BaseStream.Seek(0, SeekOrigin.End)
-			w.Write(CLng(6872032672382146635))
+			w.Write(6872032672382146635)
 			w.BaseStream.Seek(0, SeekOrigin.End)
-			w.Write(CLng(5426335332861301582))
+			w.Write(5426335332861301582)
 			w.BaseStream.Seek(0, SeekOrigin.End)
-			w.Write(CLng(4340159772215823198))
+			w.Write(4340159772215823198)
 			w.Close()
 			' The source is overwritten only after the new file is complete and closed, so a
 			' failure before this point leaves the unpacked file unchanged.

@@ -250,65 +250,55 @@ Partial Public Class MainForm
                     For i = 0 To 4
                         If DataPoints(i) = 0 Then Continue For
                         bw.BaseStream.Seek(44 + (i * 12), SeekOrigin.Begin)
-                        bw.Write(Convert.ToInt32(DataPoints(i) + SizeDif))
+                        bw.Write(DataPoints(i) + SizeDif)
                     Next
                 End If
                 'Face Size Changer
                 bw.BaseStream.Seek(0, SeekOrigin.Begin)
                 ' This mirrors ReadHeader, which walks byte 0 minus 2 entries, so the list count
                 ' plus 2 restores the same value.
-                bw.Write(Convert.ToByte((DataList.Items.Count) + 2))
+                bw.Write(Convert.ToByte(DataList.Items.Count + 2))
                 ' Each size choice writes one Int32 into entry 0's second field at 36 and another
                 ' 8 bytes into block 0's 16-byte prefix. An index outside the listed cases writes
                 ' neither.
                 Select Case SizeIndex
                     Case 0
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H100090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H100090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H100080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H100080)
                     Case 1
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H80090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H80090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H80080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H80080)
                     Case 2
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H2AB48
-                        bw.Write(BufferInfo)
+                        bw.Write(&H2AB48)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H2AB38
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H2AB38)
                     Case 3
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H10090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H10090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H10080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H10080)
                     Case 4
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H4090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H4090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H4080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H4080)
                 End Select
 
                 ' Four fixed 8-byte values are appended in this order after the data and must stay
                 ' byte-for-byte the same.
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(6218166361497620310L))
+                bw.Write(6218166361497620310L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(6872032672382146635L))
+                bw.Write(6872032672382146635L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(5426335332861301582L))
+                bw.Write(5426335332861301582L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(4340159772215823198L))
+                bw.Write(4340159772215823198L)
                 bw.Close()
             End If
 
@@ -344,49 +334,41 @@ Partial Public Class MainForm
                     bw.Write(OldHeaer_Info)
                 End If
                 bw.BaseStream.Seek(0, SeekOrigin.Begin)
-                bw.Write(Convert.ToByte((DataList.Items.Count) + 2))
+                bw.Write(Convert.ToByte(DataList.Items.Count + 2))
                 ' The hair list has one fewer case than the face list, so the same SizeIndex
                 ' selects different values. For example, hair index 1 writes what face index 2
                 ' writes.
                 Select Case SizeIndex
                     Case 0
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H100090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H100090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H100080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H100080)
                     Case 1
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H2AB48
-                        bw.Write(BufferInfo)
+                        bw.Write(&H2AB48)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H2AB38
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H2AB38)
                     Case 2
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H10090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H10090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H10080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H10080)
                     Case 3
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
-                        Dim BufferInfo As Integer = &H4090
-                        bw.Write(BufferInfo)
+                        bw.Write(&H4090)
                         bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
-                        Dim BufferInfo2 As Integer = &H4080
-                        bw.Write(BufferInfo2)
+                        bw.Write(&H4080)
                 End Select
 
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(6218166361497620310L))
+                bw.Write(6218166361497620310L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(6872032672382146635L))
+                bw.Write(6872032672382146635L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(5426335332861301582L))
+                bw.Write(5426335332861301582L)
                 bw.BaseStream.Seek(0, SeekOrigin.End)
-                bw.Write(Convert.ToInt64(4340159772215823198L))
+                bw.Write(4340159772215823198L)
                 bw.Close()
             End If
             ' hd.bin is a scratch file shared with DisableBump. The rebuilt file replaces the
@@ -447,15 +429,15 @@ Partial Public Class MainForm
                 BumpIndex = Math.Max(BumpIndex, ImageCount - 3)
                 ' The last entry, now empty, is zeroed, which makes ReadHeader skip it because its
                 ' offset reads as zero.
-                bw.BaseStream.Seek(32 + ((BumpIndex * 12)), SeekOrigin.Begin)
-                bw.Write(Convert.ToInt32(&H0))
+                bw.BaseStream.Seek(32 + (BumpIndex * 12), SeekOrigin.Begin)
+                bw.Write(0)
                 bw.BaseStream.Seek(32 + ((BumpIndex * 12) + 4), SeekOrigin.Begin)
-                bw.Write(Convert.ToInt32(&H0))
+                bw.Write(0)
                 bw.BaseStream.Seek(32 + ((BumpIndex * 12) + 8), SeekOrigin.Begin)
-                bw.Write(Convert.ToInt32(&H0))
+                bw.Write(0)
                 bw.BaseStream.Seek(0, SeekOrigin.Begin)
                 ' Byte 0 drops by one so the count stays in step with the entries that are left.
-                bw.Write(Convert.ToByte((ImageCount - 1)))
+                bw.Write(Convert.ToByte(ImageCount - 1))
                 bw.Close()
                 Header_1 = File.ReadAllBytes(OutputFilePath)
                 File.WriteAllBytes(UnzlibPath, Header_1)
@@ -483,15 +465,15 @@ Partial Public Class MainForm
                 ' long.
                 For i = 0 To BumpCount - 1
                     bw.BaseStream.Seek(44 + (i * 12), SeekOrigin.Begin)
-                    bw.Write(Convert.ToInt32(&H0))
+                    bw.Write(0)
                     bw.BaseStream.Seek(44 + (i * 12) + 4, SeekOrigin.Begin)
-                    bw.Write(Convert.ToInt32(&H0))
+                    bw.Write(0)
                     bw.BaseStream.Seek(44 + (i * 12) + 8, SeekOrigin.Begin)
-                    bw.Write(Convert.ToInt32(&H0))
+                    bw.Write(0)
                 Next
                 bw.BaseStream.Seek(&H0, SeekOrigin.Begin)
                 ' The count drops by the number of cleared entries. For example, 5 - 3 = 2.
-                bw.Write(Convert.ToByte((MainImageCount - BumpCount)))
+                bw.Write(Convert.ToByte(MainImageCount - BumpCount))
                 bw.Close()
 
                 Dim HD_Buffer As Byte() = File.ReadAllBytes(OutputFilePath)

@@ -55,7 +55,7 @@ Partial Class MainForm
             DataWriter.BaseStream.Seek(20, SeekOrigin.Begin)
             ' The second marker now sits right after the first texture. For example, with
             ' DataArray 64 and a 1000-byte HD map, 64 + 16 + 1000 = 1080.
-            DataWriter.Write(Convert.ToInt32(DataObject.Length + MapMarker.Length + HDMap.Length))
+            DataWriter.Write(DataObject.Length + MapMarker.Length + HDMap.Length)
             ' The local is refreshed so the flag writes below land in the new second marker and
             ' not in the old one. It must stay ahead of the Select Case.
             PostionData = DataObject.Length + MapMarker.Length + HDMap.Length
@@ -70,7 +70,7 @@ Partial Class MainForm
             DataWriter.BaseStream.Seek(32, SeekOrigin.Begin)
             ' The third marker comes after the bump map. Continuing the example with a 500-byte
             ' bump map, 64 + 16 + 1000 + 16 + 500 = 1596.
-            DataWriter.Write(Convert.ToInt32(DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length))
+            DataWriter.Write(DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length)
             PostionData3 = DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length
             'Clear File
             DataWriter.BaseStream.Seek(0, SeekOrigin.Begin)
@@ -159,13 +159,13 @@ Partial Class MainForm
             ' Writes a fixed trailer of four 64-bit values, 32 bytes in all, after the rebuilt
             ' content.
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(6218166361497620310))
+            DataWriter.Write(6218166361497620310)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(6872032672382146635))
+            DataWriter.Write(6872032672382146635)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(5426335332861301582))
+            DataWriter.Write(5426335332861301582)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(4340159772215823198))
+            DataWriter.Write(4340159772215823198)
             DataWriter.Close()
             ' The writer has to be closed before the temp file is read back. The result replaces
             ' UnzlibPath in place.
@@ -287,13 +287,13 @@ Partial Class MainForm
             DataWriter.BaseStream.Seek(DataObject.Length, SeekOrigin.Begin)
             DataWriter.Write(HDMap)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(6218166361497620310))
+            DataWriter.Write(6218166361497620310)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(6872032672382146635))
+            DataWriter.Write(6872032672382146635)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(5426335332861301582))
+            DataWriter.Write(5426335332861301582)
             DataWriter.BaseStream.Seek(0, SeekOrigin.End)
-            DataWriter.Write(CLng(4340159772215823198))
+            DataWriter.Write(4340159772215823198)
             DataWriter.Close()
             Dim bytestoReopen = File.ReadAllBytes(TempFile)
             File.WriteAllBytes(UnzlibPath, bytestoReopen)
