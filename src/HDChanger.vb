@@ -5,7 +5,7 @@ Public Class HDChanger
     ''' <summary>
     ''' Shared by every HDChanger instance and used only for the pack step.
     ''' </summary>
-    Public Shared dat As New Winsar_Pes.WinsarPes
+    Public Shared Packer As New Winsar_Pes.WinsarPes
 
     Public Shared closeF As Boolean = False
 
@@ -131,7 +131,7 @@ Public Class HDChanger
                 ' The list index is passed as the resize type, so item order carries meaning:
                 ' index 0 is the item labelled Resize Type 1.
                 MainForm.Face_Hair.HD(Application.StartupPath & "\docs\Temp\Face\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Face\NewTexture.dds", Face_DataBox.SelectedIndex, MainForm.List_FaceHair_Panel, True, False)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Face\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Face\File.Bin.unzlib")
                 ' Winsar_Pack must run first, because the file copied here is the packed
                 ' File.Bin.unzlib.zlib beside the unpacked one.
                 If Save("Save Edited Face File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Face\File.Bin.unzlib.zlib") = True Then
@@ -151,7 +151,7 @@ Public Class HDChanger
                 Panel1.Visible = False
                 Panel2.BringToFront()
                 MainForm.Face_Hair.HD(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Hair\NewTexture.dds", Hair_DataBox.SelectedIndex, MainForm.List_FaceHair_Panel, False, True)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib")
                 If Save("Save Edited Hair File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Hair File Save", 5000, ToolTipIcon.Info)
                     closeF = True
@@ -168,7 +168,7 @@ Public Class HDChanger
                 Panel1.Visible = False
                 Panel2.BringToFront()
                 MainForm.Ball.HD(Application.StartupPath & "\docs\Temp\Ball\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Ball\NewTexture.dds", Application.StartupPath & "\docs\Temp\Ball\NewBump.dds", Application.StartupPath & "\docs\Temp\Ball\NewHTexture.dds", Ball_DataBox.SelectedIndex, MainForm.List_Ball_Panel)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Ball\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Ball\File.Bin.unzlib")
                 If Save("Save Edited Ball File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Ball\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Ball File Save", 5000, ToolTipIcon.Info)
                     closeF = True
@@ -185,7 +185,7 @@ Public Class HDChanger
                 Panel1.Visible = False
                 Panel2.BringToFront()
                 MainForm.Boot.HD(Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Boot\NewTexture.dds", Application.StartupPath & "\docs\Temp\Boot\NewBump.dds", Application.StartupPath & "\docs\Temp\Boot\NewHTexture.dds", Boot_DataBox.SelectedIndex, MainForm.List_Boot_Panel)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib")
                 If Save("Save Edited Boot File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Boot File Save", 5000, ToolTipIcon.Info)
                     closeF = True
@@ -207,7 +207,7 @@ Public Class HDChanger
                 Panel1.Visible = False
                 Panel2.BringToFront()
                 MainForm.BootPrw.HD(Application.StartupPath & "\docs\Temp\Boot-Perview\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Boot-Perview\NewTexture.dds", Application.StartupPath & "\docs\Temp\Boot-Perview\NewBump.dds", Application.StartupPath & "\docs\Temp\Boot-Perview\NewHTexture.dds", Application.StartupPath & "\docs\Temp\Boot-Perview\NewTextureMode.dds", Application.StartupPath & "\docs\Temp\Boot-Perview\NewBumpMode.dds", Application.StartupPath & "\docs\Temp\Boot-Perview\NewHTextureMode.dds", Bootperview_DataBox.SelectedIndex, MainForm.List_BootPrw_Panel)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Boot-Perview\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Boot-Perview\File.Bin.unzlib")
                 If Save("Save Edited Boot-Perview File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Boot-Perview\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Boot-Prw File Save", 5000, ToolTipIcon.Info)
                     closeF = True
@@ -224,7 +224,7 @@ Public Class HDChanger
                 Panel1.Visible = False
                 Panel2.BringToFront()
                 MainForm.Glove.HD(Application.StartupPath & "\docs\Temp\Glove\File.Bin.unzlib", Application.StartupPath & "\docs\Temp\Glove\NewTexture.dds", Application.StartupPath & "\docs\Temp\Glove\NewBump.dds", Application.StartupPath & "\docs\Temp\Glove\NewHTexture.dds", Glove_DataBox.SelectedIndex, MainForm.List_Glove_Panel)
-                dat.Winsar_Pack(Application.StartupPath & "\docs\Temp\Glove\File.Bin.unzlib")
+                Packer.Winsar_Pack(Application.StartupPath & "\docs\Temp\Glove\File.Bin.unzlib")
                 If Save("Save Edited Glove File", "Binary Pes File (*.Bin)|*.Bin", Application.StartupPath & "\docs\Temp\Glove\File.Bin.unzlib.zlib") = True Then
                     MainForm.Manager.CreateNotify("Successfull Edited Glove File Save", 5000, ToolTipIcon.Info)
                     closeF = True
@@ -261,17 +261,17 @@ Public Class HDChanger
         ' The Bitmap constructor takes width first, so this resize makes an image Height pixels
         ' wide and Width pixels tall. The size boxes and the fixed 128, 256 calls are written to
         ' match: 128, 256 gives a 256 wide, 128 tall image.
-        Dim tempBit As Bitmap = New Bitmap(ImagePath)
+        Dim SourceBmp As Bitmap = New Bitmap(ImagePath)
 
         ' Declare n Assign the bitmap object
-        Dim ngaco As Bitmap
+        Dim ResizedBmp As Bitmap
 
         ' Assign the new Bitmap object value
-        ngaco = New Bitmap(tempBit, Height, Width)
+        ResizedBmp = New Bitmap(SourceBmp, Height, Width)
         ' and save This As Temp PNG
-        ngaco.Save(Application.StartupPath & "\docs\Temp\Temp.png")
-        ngaco.Dispose()
-        tempBit.Dispose()
+        ResizedBmp.Save(Application.StartupPath & "\docs\Temp\Temp.png")
+        ResizedBmp.Dispose()
+        SourceBmp.Dispose()
 
         'Edit The Temp File
         ' Load the image.
@@ -309,13 +309,13 @@ Public Class HDChanger
     ''' Copies the finished file to the path the user picks. It returns True only on OK. A cancel
     ''' returns Nothing, which the callers' "= True" test treats as not saved.
     ''' </summary>
-    Public Function Save(ByVal Title As String, ByVal Filter As String, ByVal OrginalPath As String)
+    Public Function Save(ByVal Title As String, ByVal Filter As String, ByVal OriginalPath As String)
         Dim sfd As New SaveFileDialog()
         sfd.Title = Title
         sfd.Filter = Filter
 
         If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            FileCopy(OrginalPath, sfd.FileName)
+            FileCopy(OriginalPath, sfd.FileName)
             Return True
         End If
     End Function

@@ -1674,14 +1674,14 @@ Public Class HDProcess
         ''' This returns True after copying to the chosen file. On cancel it falls off the end and
         ''' returns Nothing, which does not equal True at the callers.
         ''' </summary>
-        Public Shared Function Save(ByVal Title As String, ByVal Filter As String, ByVal OrginalPath As String)
+        Public Shared Function Save(ByVal Title As String, ByVal Filter As String, ByVal OriginalPath As String)
             With New SaveFileDialog
                 .Title = Title
                 .Filter = Filter
                 If .ShowDialog = DialogResult.OK Then
                     ' The temp file stays in place after the copy, so a later save can copy it
                     ' again.
-                    FileCopy(OrginalPath, .FileName)
+                    FileCopy(OriginalPath, .FileName)
                     Return True
                 End If
             End With

@@ -14,7 +14,7 @@ Partial Public Class MainForm
             OpenDialog.Filter = "Binary Pes File (*.Bin)|*.Bin"
             If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Manager.ClearPicturebox(MainForm.TextureBox_2)
-                Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Ball")
+                Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Ball")
                 TxtAdress.Text = OpenDialog.FileName
                 ' The previous package's files are deleted before copying, so ReadHeader cannot
                 ' read a stale .unzlib if unpacking does not produce a new one.
@@ -44,11 +44,11 @@ Partial Public Class MainForm
             Dim BinaryReader = New BinaryReader(File.Open(FilePath, FileMode.Open))
             DataList.Items.Clear()
             BinaryReader.BaseStream.Seek(0, SeekOrigin.Begin)
-            Dim i3 As Byte = BinaryReader.ReadByte
-            For i = 0 To i3 - 1 - 1
+            Dim EntryCount As Byte = BinaryReader.ReadByte
+            For i = 0 To EntryCount - 1 - 1
                 BinaryReader.BaseStream.Seek(20 + i * 12, SeekOrigin.Begin)
-                Dim valz As Integer = BinaryReader.ReadInt32
-                If valz <> 0 Then
+                Dim BlockStart As Integer = BinaryReader.ReadInt32
+                If BlockStart <> 0 Then
                     TextureCount += 1
                     DataList.Items.Add("Data Block - " & TextureCount)
                 End If
@@ -125,59 +125,59 @@ Partial Public Class MainForm
             ' So 20, 32 and 44 hold the offsets of blocks 0, 1 and 2, and the size fields written
             ' below sit 4 bytes after each.
             BinaryReader.BaseStream.Seek(20, SeekOrigin.Begin)
-            Dim i1 As Integer = BinaryReader.ReadInt32
+            Dim Block0Start As Integer = BinaryReader.ReadInt32
             BinaryReader.BaseStream.Seek(32, SeekOrigin.Begin)
-            Dim i2 As Integer = BinaryReader.ReadInt32
+            Dim Block1Start As Integer = BinaryReader.ReadInt32
             BinaryReader.BaseStream.Seek(44, SeekOrigin.Begin)
-            Dim i8 As Integer = BinaryReader.ReadInt32
+            Dim Block2Start As Integer = BinaryReader.ReadInt32
 
 
             BinaryReader.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Everything before block 0, including the header and the table, is copied as is. Its
             ' offset and size fields are patched later by seeking back.
-            Dim Info As Byte() = BinaryReader.ReadBytes(i1)
-            BinaryReader.BaseStream.Seek(i1, SeekOrigin.Begin)
-            Dim NewHeader = BinaryReader.ReadBytes(16)
-            BinaryReader.BaseStream.Seek(i2, SeekOrigin.Begin)
-            Dim ColorHeader = BinaryReader.ReadBytes(16)
-            BinaryReader.BaseStream.Seek(i8, SeekOrigin.Begin)
-            Dim CamaraHeader As Byte() = BinaryReader.ReadBytes(16)
+            Dim Info As Byte() = BinaryReader.ReadBytes(Block0Start)
+            BinaryReader.BaseStream.Seek(Block0Start, SeekOrigin.Begin)
+            Dim Block0Header = BinaryReader.ReadBytes(16)
+            BinaryReader.BaseStream.Seek(Block1Start, SeekOrigin.Begin)
+            Dim Block1Header = BinaryReader.ReadBytes(16)
+            BinaryReader.BaseStream.Seek(Block2Start, SeekOrigin.Begin)
+            Dim Block2Header As Byte() = BinaryReader.ReadBytes(16)
             BinaryReader.Close()
 
             Dim HDHeaderWriter As BinaryWriter = New BinaryWriter(File.Open(HD_File, FileMode.Create))
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             HDHeaderWriter.Write(Info)
             HDHeaderWriter.BaseStream.Seek(Info.Length, SeekOrigin.Begin)
-            HDHeaderWriter.Write(NewHeader)
+            HDHeaderWriter.Write(Block0Header)
             'Write new size
             Dim ColorTexture() As Byte = File.ReadAllBytes(HDTexture)
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16, SeekOrigin.Begin)
             HDHeaderWriter.Write(ColorTexture)
-            ' Block 0 still starts right after Info, so its offset stays i1.
+            ' Block 0 still starts right after Info, so its offset stays Block0Start.
             HDHeaderWriter.BaseStream.Seek(20, SeekOrigin.Begin)
-            HDHeaderWriter.Write(i1)
+            HDHeaderWriter.Write(Block0Start)
             '----------------
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length, SeekOrigin.Begin)
-            HDHeaderWriter.Write(ColorHeader)
+            HDHeaderWriter.Write(Block1Header)
             Dim BumpTexture() As Byte = File.ReadAllBytes(HDBump)
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length + 16, SeekOrigin.Begin)
             HDHeaderWriter.Write(BumpTexture)
             HDHeaderWriter.BaseStream.Seek(32, SeekOrigin.Begin)
             ' The offsets of the following blocks shift with the new texture lengths. For example,
             ' a 64-byte Info and a 1048704-byte colour texture put block 1 at 64 + 16 + 1048704 =
-            ' 1048784. i2 and i8 are updated so the block header size fields below land inside the
-            ' new blocks.
-            HDHeaderWriter.Write(Info.Length + NewHeader.Length + ColorTexture.Length)
-            i2 = Info.Length + NewHeader.Length + ColorTexture.Length
+            ' 1048784. Block1Start and Block2Start are updated so the block header size fields
+            ' below land inside the new blocks.
+            HDHeaderWriter.Write(Info.Length + Block0Header.Length + ColorTexture.Length)
+            Block1Start = Info.Length + Block0Header.Length + ColorTexture.Length
             '----------------
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length + 16 + BumpTexture.Length, SeekOrigin.Begin)
-            HDHeaderWriter.Write(CamaraHeader)
+            HDHeaderWriter.Write(Block2Header)
             Dim HighTexture() As Byte = File.ReadAllBytes(HDHTexture)
             HDHeaderWriter.BaseStream.Seek(Info.Length + 16 + ColorTexture.Length + 16 + BumpTexture.Length + 16, SeekOrigin.Begin)
             HDHeaderWriter.Write(HighTexture)
             HDHeaderWriter.BaseStream.Seek(44, SeekOrigin.Begin)
-            HDHeaderWriter.Write(Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length)
-            i8 = Info.Length + NewHeader.Length + ColorTexture.Length + ColorHeader.Length + BumpTexture.Length
+            HDHeaderWriter.Write(Info.Length + Block0Header.Length + ColorTexture.Length + Block1Header.Length + BumpTexture.Length)
+            Block2Start = Info.Length + Block0Header.Length + ColorTexture.Length + Block1Header.Length + BumpTexture.Length
             '----------------
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             ' ReadHeader scans count − 1 table entries, so storing the list count, at most the three
@@ -190,68 +190,68 @@ Partial Public Class MainForm
             Select Case SizeIndex
                 Case 0
                     HDHeaderWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    Dim Size = 1048720
-                    HDHeaderWriter.Write(Size)
+                    Dim TableSize = 1048720
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(48, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     '----------
-                    HDHeaderWriter.BaseStream.Seek(i1 + 8, SeekOrigin.Begin)
-                    Dim Size1 = 1048704
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i2 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i8 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
+                    HDHeaderWriter.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
+                    Dim HeaderSize = 1048704
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block1Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block2Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
                 Case 1
                     HDHeaderWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    Dim Size = 174920
-                    HDHeaderWriter.Write(Size)
+                    Dim TableSize = 174920
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(48, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     '----------
-                    HDHeaderWriter.BaseStream.Seek(i1 + 8, SeekOrigin.Begin)
-                    Dim Size1 = 174904
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i2 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i8 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
+                    HDHeaderWriter.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
+                    Dim HeaderSize = 174904
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block1Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block2Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
                 Case 2
                     HDHeaderWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    Dim Size = 65680
-                    HDHeaderWriter.Write(Size)
+                    Dim TableSize = 65680
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(48, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     '----------
-                    HDHeaderWriter.BaseStream.Seek(i1 + 8, SeekOrigin.Begin)
-                    Dim Size1 = 65664
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i2 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i8 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
+                    HDHeaderWriter.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
+                    Dim HeaderSize = 65664
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block1Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block2Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
                 Case 3
                     HDHeaderWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    Dim Size = 16528
-                    HDHeaderWriter.Write(Size)
+                    Dim TableSize = 16528
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     HDHeaderWriter.BaseStream.Seek(48, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size)
+                    HDHeaderWriter.Write(TableSize)
                     '----------
-                    HDHeaderWriter.BaseStream.Seek(i1 + 8, SeekOrigin.Begin)
-                    Dim Size1 = 16512
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i2 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
-                    HDHeaderWriter.BaseStream.Seek(i8 + 8, SeekOrigin.Begin)
-                    HDHeaderWriter.Write(Size1)
+                    HDHeaderWriter.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
+                    Dim HeaderSize = 16512
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block1Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
+                    HDHeaderWriter.BaseStream.Seek(Block2Start + 8, SeekOrigin.Begin)
+                    HDHeaderWriter.Write(HeaderSize)
             End Select
 
             HDHeaderWriter.BaseStream.Seek(0, SeekOrigin.End)
@@ -282,7 +282,7 @@ Partial Public Class MainForm
             OpenDialog.Filter = "Binary Pes File (*.Bin)|*.Bin"
             If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Manager.ClearPicturebox(MainForm.TextureBox_3)
-                Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot")
+                Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot")
                 TxtAdress.Text = OpenDialog.FileName
                 If MainForm.Fs.FileExists(Application.StartupPath & "\docs\Temp\Boot\File.Bin") Then FileSystem.Kill(Application.StartupPath & "\docs\Temp\Boot\File.Bin")
                 If MainForm.Fs.FileExists(Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib") Then FileSystem.Kill(Application.StartupPath & "\docs\Temp\Boot\File.Bin.unzlib")
@@ -307,11 +307,11 @@ Partial Public Class MainForm
             Dim BinaryReader = New BinaryReader(File.Open(FilePath, FileMode.Open))
             DataList.Items.Clear()
             BinaryReader.BaseStream.Seek(0, SeekOrigin.Begin)
-            Dim i3 As Byte = BinaryReader.ReadByte
-            For i = 0 To i3 - 1 - 1
+            Dim EntryCount As Byte = BinaryReader.ReadByte
+            For i = 0 To EntryCount - 1 - 1
                 BinaryReader.BaseStream.Seek(8 + i * 12, SeekOrigin.Begin)
-                Dim valz As Integer = BinaryReader.ReadInt32
-                If valz <> 0 Then
+                Dim BlockStart As Integer = BinaryReader.ReadInt32
+                If BlockStart <> 0 Then
                     TextureCount += 1
                     DataList.Items.Add("Data Block - " & TextureCount)
                 End If

@@ -12,36 +12,36 @@ Partial Public Class MainForm
             ' The pointer table holds 12-byte entries starting at offset 8. These four reads take
             ' the offsets of the first four blocks.
             BinReader.BaseStream.Seek(8, SeekOrigin.Begin)
-            Dim DataAddress As Integer = BinReader.ReadInt32
+            Dim FirstAddress As Integer = BinReader.ReadInt32
 
             BinReader.BaseStream.Seek(20, SeekOrigin.Begin)
-            Dim SecandAddress As Integer = BinReader.ReadInt32
+            Dim SecondAddress As Integer = BinReader.ReadInt32
 
             BinReader.BaseStream.Seek(32, SeekOrigin.Begin)
-            Dim ThirdtAddress As Integer = BinReader.ReadInt32
+            Dim ThirdAddress As Integer = BinReader.ReadInt32
 
             BinReader.BaseStream.Seek(44, SeekOrigin.Begin)
-            Dim FourthtAddress As Integer = BinReader.ReadInt32
+            Dim FourthAddress As Integer = BinReader.ReadInt32
 
             BinReader.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Everything before the first block is copied as-is, including the pointer table,
             ' which is patched after all the data is written.
-            Dim TopOfFile() As Byte = BinReader.ReadBytes(DataAddress)
+            Dim TopOfFile() As Byte = BinReader.ReadBytes(FirstAddress)
 
-            BinReader.BaseStream.Seek(FourthtAddress, SeekOrigin.Begin)
+            BinReader.BaseStream.Seek(FourthAddress, SeekOrigin.Begin)
             ' Everything from the fourth block onward is kept unchanged as the tail.
-            Dim EndOfFile() As Byte = BinReader.ReadBytes(FileLen(UnzlibPath) - FourthtAddress)
+            Dim EndOfFile() As Byte = BinReader.ReadBytes(FileLen(UnzlibPath) - FourthAddress)
 
-            BinReader.BaseStream.Seek(DataAddress, SeekOrigin.Begin)
+            BinReader.BaseStream.Seek(FirstAddress, SeekOrigin.Begin)
             ' Only the 16-byte header of each of the first three blocks is kept. Their texture
             ' data is replaced by the new files.
-            Dim Data() As Byte = BinReader.ReadBytes(16)
+            Dim FirstPart() As Byte = BinReader.ReadBytes(16)
 
-            BinReader.BaseStream.Seek(SecandAddress, SeekOrigin.Begin)
-            Dim SecandPart() As Byte = BinReader.ReadBytes(16)
+            BinReader.BaseStream.Seek(SecondAddress, SeekOrigin.Begin)
+            Dim SecondPart() As Byte = BinReader.ReadBytes(16)
 
-            BinReader.BaseStream.Seek(ThirdtAddress, SeekOrigin.Begin)
-            Dim ThirdtPart() As Byte = BinReader.ReadBytes(16)
+            BinReader.BaseStream.Seek(ThirdAddress, SeekOrigin.Begin)
+            Dim ThirdPart() As Byte = BinReader.ReadBytes(16)
 
             BinReader.Close()
 
@@ -51,14 +51,14 @@ Partial Public Class MainForm
             BinWriter.Write(TopOfFile)
 
             BinWriter.BaseStream.Seek(TopOfFile.Length, SeekOrigin.Begin)
-            BinWriter.Write(Data)
+            BinWriter.Write(FirstPart)
 
             Dim HdTextureBytes() As Byte = File.ReadAllBytes(HDTexture)
             BinWriter.BaseStream.Seek(TopOfFile.Length + 16, SeekOrigin.Begin)
             BinWriter.Write(HdTextureBytes)
 
             BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length, SeekOrigin.Begin)
-            BinWriter.Write(SecandPart)
+            BinWriter.Write(SecondPart)
 
             Dim NorMapBytes() As Byte = File.ReadAllBytes(HDBump)
             BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length + 16, SeekOrigin.Begin)
@@ -68,31 +68,31 @@ Partial Public Class MainForm
             ' With a 256-byte top, 1000-byte colour, 500-byte normal map and 300-byte extra
             ' texture, offset 20 gets 1272, offset 32 gets 1788 and offset 44 gets 2120.
             BinWriter.BaseStream.Seek(20, SeekOrigin.Begin)
-            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length)
+            BinWriter.Write(TopOfFile.Length + FirstPart.Length + HdTextureBytes.Length)
             ' The local copies are updated so that the size patch below writes into the moved
-            ' block headers, not the old ones. DataAddress keeps its value because the top section
+            ' block headers, not the old ones. FirstAddress keeps its value because the top section
             ' ends exactly there.
-            SecandAddress = TopOfFile.Length + Data.Length + HdTextureBytes.Length
+            SecondAddress = TopOfFile.Length + FirstPart.Length + HdTextureBytes.Length
 
             BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length + 16 + NorMapBytes.Length, SeekOrigin.Begin)
-            BinWriter.Write(ThirdtPart)
+            BinWriter.Write(ThirdPart)
 
-            Dim EmptyDataBytes() As Byte = File.ReadAllBytes(HDHTexture)
+            Dim ExtraTextureBytes() As Byte = File.ReadAllBytes(HDHTexture)
             BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length + 16 + NorMapBytes.Length + 16, SeekOrigin.Begin)
-            BinWriter.Write(EmptyDataBytes)
+            BinWriter.Write(ExtraTextureBytes)
 
             BinWriter.BaseStream.Seek(32, SeekOrigin.Begin)
-            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length)
-            ThirdtAddress = TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length
+            BinWriter.Write(TopOfFile.Length + FirstPart.Length + HdTextureBytes.Length + SecondPart.Length + NorMapBytes.Length)
+            ThirdAddress = TopOfFile.Length + FirstPart.Length + HdTextureBytes.Length + SecondPart.Length + NorMapBytes.Length
 
             ' Seeking 16 bytes past the end of the extra texture leaves a gap, and the tail goes
             ' after it. The pointer written at 44 counts the same extra 16 bytes, so these two
             ' must change together.
-            BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length + 16 + NorMapBytes.Length + 16 + EmptyDataBytes.Length + 16, SeekOrigin.Begin)
+            BinWriter.BaseStream.Seek(TopOfFile.Length + 16 + HdTextureBytes.Length + 16 + NorMapBytes.Length + 16 + ExtraTextureBytes.Length + 16, SeekOrigin.Begin)
             BinWriter.Write(EndOfFile)
 
             BinWriter.BaseStream.Seek(44, SeekOrigin.Begin)
-            BinWriter.Write(TopOfFile.Length + Data.Length + HdTextureBytes.Length + SecandPart.Length + NorMapBytes.Length + ThirdtPart.Length + EmptyDataBytes.Length + 16)
+            BinWriter.Write(TopOfFile.Length + FirstPart.Length + HdTextureBytes.Length + SecondPart.Length + NorMapBytes.Length + ThirdPart.Length + ExtraTextureBytes.Length + 16)
 
             BinWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Byte 0 is the count that ReadHeader reads, and it reads one table entry fewer than
@@ -105,84 +105,84 @@ Partial Public Class MainForm
             Select Case SizeIndex
                 Case 0
                     BinWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim TextureWidth As Integer = &H80090
-                    BinWriter.Write(TextureWidth)
+                    Dim TableSize As Integer = &H80090
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
-                    BinWriter.BaseStream.Seek(DataAddress + 8, SeekOrigin.Begin)
-                    Dim TextureHeight As Integer = &H80080
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(FirstAddress + 8, SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H80080
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(SecandAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(SecondAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(ThirdtAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(ThirdAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
                 Case 1
                     BinWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim TextureWidth As Integer = &H2AB48
-                    BinWriter.Write(TextureWidth)
+                    Dim TableSize As Integer = &H2AB48
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
-                    BinWriter.BaseStream.Seek(DataAddress + 8, SeekOrigin.Begin)
-                    Dim TextureHeight As Integer = &H2AB38
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(FirstAddress + 8, SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H2AB38
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(SecandAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(SecondAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(ThirdtAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(ThirdAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
                 Case 2
                     BinWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim TextureWidth As Integer = &H10090
-                    BinWriter.Write(TextureWidth)
+                    Dim TableSize As Integer = &H10090
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
-                    BinWriter.BaseStream.Seek(DataAddress + 8, SeekOrigin.Begin)
-                    Dim TextureHeight As Integer = &H10080
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(FirstAddress + 8, SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H10080
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(SecandAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(SecondAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(ThirdtAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(ThirdAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
                 Case 3
                     BinWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim TextureWidth As Integer = &H4090
-                    BinWriter.Write(TextureWidth)
+                    Dim TableSize As Integer = &H4090
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
                     BinWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    BinWriter.Write(TextureWidth)
+                    BinWriter.Write(TableSize)
 
-                    BinWriter.BaseStream.Seek(DataAddress + 8, SeekOrigin.Begin)
-                    Dim TextureHeight As Integer = &H4080
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(FirstAddress + 8, SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H4080
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(SecandAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(SecondAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
 
-                    BinWriter.BaseStream.Seek(ThirdtAddress + 8, SeekOrigin.Begin)
-                    BinWriter.Write(TextureHeight)
+                    BinWriter.BaseStream.Seek(ThirdAddress + 8, SeekOrigin.Begin)
+                    BinWriter.Write(HeaderSize)
             End Select
 
             ' The four fixed values are appended after the current end of the temporary file, in
@@ -221,7 +221,7 @@ Partial Public Class MainForm
             OpenDialog.Filter = "Binary Pes File (*.Bin)|*.Bin"
             If OpenDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Manager.ClearPicturebox(MainForm.TextureBox_4)
-                Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
+                Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
                 TxtAdress.Text = OpenDialog.FileName
                 ' Leftovers from an earlier file are removed, so the header is read only from this
                 ' unpack.

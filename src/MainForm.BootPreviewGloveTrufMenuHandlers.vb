@@ -157,20 +157,20 @@ Partial Public Class MainForm
 #Region "File_Editing_Buttoms"
     Private Sub Truf_Image_Zoom_Slider_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Truf_Image_Zoom_Slider.Scroll
         On Error Resume Next
-        Dim Trieveb_Bmp As Bitmap
+        Dim Truf_Bmp As Bitmap
         Dim File_Index As Integer = List_Truf_Panel.SelectedIndex
         ' Turf previews use the same index-based name, but the selection handler reads File.Bin
         ' without an index.
-        Trieveb_Bmp = New Bitmap(Application.StartupPath + "\docs\Temp\Truf\Texture - " & File_Index & ".dds.bmp")
-        Manager.Texture.ZoomImage(TextureBox_6, Trieveb_Bmp, Truf_Image_Zoom_Slider.Value, txt_TrufTexture_Width.Text, txt_TrufTexture_Height.Text, True)
+        Truf_Bmp = New Bitmap(Application.StartupPath + "\docs\Temp\Truf\Texture - " & File_Index & ".dds.bmp")
+        Manager.Texture.ZoomImage(TextureBox_6, Truf_Bmp, Truf_Image_Zoom_Slider.Value, txt_TrufTexture_Width.Text, txt_TrufTexture_Height.Text, True)
     End Sub
 
     Private Sub Truf_Image_Zoom_Slider_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Truf_Image_Zoom_Slider.ValueChanged
         On Error Resume Next
-        Dim Trieveb_Bmp As Bitmap
+        Dim Truf_Bmp As Bitmap
         Dim File_Index As Integer = List_Truf_Panel.SelectedIndex
-        Trieveb_Bmp = New Bitmap(Application.StartupPath + "\docs\Temp\Truf\Texture - " & File_Index & ".dds.bmp")
-        Manager.Texture.ZoomImage(TextureBox_6, Trieveb_Bmp, Truf_Image_Zoom_Slider.Value, txt_TrufTexture_Width.Text, txt_TrufTexture_Height.Text, True)
+        Truf_Bmp = New Bitmap(Application.StartupPath + "\docs\Temp\Truf\Texture - " & File_Index & ".dds.bmp")
+        Manager.Texture.ZoomImage(TextureBox_6, Truf_Bmp, Truf_Image_Zoom_Slider.Value, txt_TrufTexture_Width.Text, txt_TrufTexture_Height.Text, True)
     End Sub
 
     Private Sub Btn_Export_Truf_BMP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Export_Truf_BMP.Click

@@ -46,22 +46,22 @@ Partial Public Class MainForm
 			r.BaseStream.Seek(Testing_Start, SeekOrigin.Begin) ''seek start of buffer
 			' Only the 16-byte block headers are kept from the old sections; the old section data
 			' is dropped.
-			Dim t As Byte() = r.ReadBytes(16) ''reading buffer
+			Dim Testing_Header As Byte() = r.ReadBytes(16) ''reading buffer
 			''
 			r.BaseStream.Seek(Texturing_Start, SeekOrigin.Begin) ''seek start of core texturebox
-			Dim x As Byte() = r.ReadBytes(16)
+			Dim Texturing_Header As Byte() = r.ReadBytes(16)
 			''
 			r.BaseStream.Seek(Bumping_Start, SeekOrigin.Begin) ''seek start of core bumpbox
-			Dim a As Byte() = r.ReadBytes(16)
+			Dim Bumping_Header As Byte() = r.ReadBytes(16)
 			''
 			r.BaseStream.Seek(Loading_Start, SeekOrigin.Begin) ''seek start of core loading
-			Dim l As Byte() = r.ReadBytes(16)
+			Dim Loading_Header As Byte() = r.ReadBytes(16)
 			''
 			r.BaseStream.Seek(TextureDiffuse_Start, SeekOrigin.Begin) ''seek Start Of Texture Diffuse
-			Dim td As Byte() = r.ReadBytes(16)
+			Dim TextureDiffuse_Header As Byte() = r.ReadBytes(16)
 			''
 			r.BaseStream.Seek(BumpDiffuse_Start, SeekOrigin.Begin) ''seek Start Of Bump Diffuse
-			Dim bd As Byte() = r.ReadBytes(16)
+			Dim BumpDiffuse_Header As Byte() = r.ReadBytes(16)
 			r.Close()
 			''
 			''' start writing new file sections
@@ -70,76 +70,76 @@ Partial Public Class MainForm
 			w.Write(Test) ''writing Unknow data which exist in head of the file
 			''
 			w.BaseStream.Seek(Test.Length, SeekOrigin.Begin)
-			w.Write(t) ''writing test buffer
+			w.Write(Testing_Header) ''writing test buffer
 			''
-			Dim tds() As Byte = System.IO.File.ReadAllBytes(HDTexture) ''reading new Texture Diffuse
+			Dim Texture_Data() As Byte = System.IO.File.ReadAllBytes(HDTexture) ''reading new Texture Diffuse
 			w.BaseStream.Seek(Test.Length + 16, SeekOrigin.Begin) '' seeking start of section
-			w.Write(tds)
+			w.Write(Texture_Data)
 			''
-			w.BaseStream.Seek(Test.Length + 16 + tds.Length, SeekOrigin.Begin) ''seeking start of buffer
-			w.Write(x)
+			w.BaseStream.Seek(Test.Length + 16 + Texture_Data.Length, SeekOrigin.Begin) ''seeking start of buffer
+			w.Write(Texturing_Header)
 			''
-			Dim bds() As Byte = IO.File.ReadAllBytes(HDBump) ''reading new Bump Diffuse
-			w.BaseStream.Seek(Test.Length + 16 + tds.Length + 16, SeekOrigin.Begin)
-			w.Write(bds)
+			Dim Bump_Data() As Byte = IO.File.ReadAllBytes(HDBump) ''reading new Bump Diffuse
+			w.BaseStream.Seek(Test.Length + 16 + Texture_Data.Length + 16, SeekOrigin.Begin)
+			w.Write(Bump_Data)
 			''
 			w.BaseStream.Seek(20, SeekOrigin.Begin) ''update texturing_start
 			' New start = header + block header + new data, e.g. 96 + 16 + 100 = 212; the local
 			' copy is updated because the size fields below are written relative to the new
 			' starts.
-			w.Write(Test.Length + t.Length + tds.Length)
-			Texturing_Start = (Test.Length + t.Length + tds.Length)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length)
+			Texturing_Start = (Test.Length + Testing_Header.Length + Texture_Data.Length)
 			''
-			w.BaseStream.Seek(Test.Length + 16 + tds.Length + 16 + bds.Length, SeekOrigin.Begin)
-			w.Write(a)
+			w.BaseStream.Seek(Test.Length + 16 + Texture_Data.Length + 16 + Bump_Data.Length, SeekOrigin.Begin)
+			w.Write(Bumping_Header)
 			''
-			Dim b() As Byte = IO.File.ReadAllBytes(HDHTexture) ''reading new Bump core
-			w.BaseStream.Seek(Test.Length + 16 + tds.Length + 16 + bds.Length + 16, SeekOrigin.Begin)
-			w.Write(b)
+			Dim HTexture_Data() As Byte = IO.File.ReadAllBytes(HDHTexture) ''reading new Bump core
+			w.BaseStream.Seek(Test.Length + 16 + Texture_Data.Length + 16 + Bump_Data.Length + 16, SeekOrigin.Begin)
+			w.Write(HTexture_Data)
 			''
 			w.BaseStream.Seek(32, SeekOrigin.Begin) ''update Bumping_Start
-			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length)
-			Bumping_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length)
+			Bumping_Start = (Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length)
 			''
-			Dim Tds_CoreStartHeader As Long = Test.Length + 16 + tds.Length + 16 + bds.Length + 16 + b.Length + 16
+			Dim Tds_CoreStartHeader As Long = Test.Length + 16 + Texture_Data.Length + 16 + Bump_Data.Length + 16 + HTexture_Data.Length + 16
 			w.BaseStream.Seek(Tds_CoreStartHeader - 16, SeekOrigin.Begin) ''seeking start of Core_Texture Diffuse
-			w.Write(l)
+			w.Write(Loading_Header)
 			''
-			Dim TdsCore() As Byte = IO.File.ReadAllBytes(HDTextureMode) ''reading new Core Loading
+			Dim TextureMode_Data() As Byte = IO.File.ReadAllBytes(HDTextureMode) ''reading new Core Loading
 			w.BaseStream.Seek(Tds_CoreStartHeader, SeekOrigin.Begin) ''seeking start of Core Loading
-			w.Write(TdsCore)
+			w.Write(TextureMode_Data)
 			''
 			w.BaseStream.Seek(44, SeekOrigin.Begin) ''update Loading Start
-			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length)
-			Loading_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length)
+			Loading_Start = (Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length)
 			''
-			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length, SeekOrigin.Begin)
-			w.Write(td)
+			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TextureMode_Data.Length, SeekOrigin.Begin)
+			w.Write(TextureDiffuse_Header)
 			''
-			Dim bd_() As Byte = IO.File.ReadAllBytes(HDBumpMode) ''reading new Core Bump Diffuse
-			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length + 16, SeekOrigin.Begin) ''seeking start of Core_Bump Diffuse
-			w.Write(bd_)
+			Dim BumpMode_Data() As Byte = IO.File.ReadAllBytes(HDBumpMode) ''reading new Core Bump Diffuse
+			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TextureMode_Data.Length + 16, SeekOrigin.Begin) ''seeking start of Core_Bump Diffuse
+			w.Write(BumpMode_Data)
 			''
 			w.BaseStream.Seek(56, SeekOrigin.Begin) ''update TextureDiffuse_Start
-			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + 16)
-			TextureDiffuse_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + 16)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + 16)
+			TextureDiffuse_Start = (Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + 16)
 			''
-			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length + 16 + bd_.Length, SeekOrigin.Begin)
-			w.Write(bd)
+			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TextureMode_Data.Length + 16 + BumpMode_Data.Length, SeekOrigin.Begin)
+			w.Write(BumpDiffuse_Header)
 			''
-			Dim b_() As Byte = IO.File.ReadAllBytes(HDHTextureMode) ''reading new Core Bump Diffuse
-			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TdsCore.Length + 16 + bd_.Length + 16, SeekOrigin.Begin) ''seeking start of Core_Bump Diffuse
-			w.Write(b_)
+			Dim HTextureMode_Data() As Byte = IO.File.ReadAllBytes(HDHTextureMode) ''reading new Core Bump Diffuse
+			w.BaseStream.Seek(Tds_CoreStartHeader + 16 + TextureMode_Data.Length + 16 + BumpMode_Data.Length + 16, SeekOrigin.Begin) ''seeking start of Core_Bump Diffuse
+			w.Write(HTextureMode_Data)
 			''
 			w.BaseStream.Seek(68, SeekOrigin.Begin) ''update BumpDiffuse_Start
-			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + 16)
-			BumpDiffuse_Start = (Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + 16)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + TextureDiffuse_Header.Length + BumpMode_Data.Length + 16)
+			BumpDiffuse_Start = (Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + TextureDiffuse_Header.Length + BumpMode_Data.Length + 16)
 			''
-			w.BaseStream.Seek(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + bd.Length + b_.Length + 16, SeekOrigin.Begin)
+			w.BaseStream.Seek(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + TextureDiffuse_Header.Length + BumpMode_Data.Length + BumpDiffuse_Header.Length + HTextureMode_Data.Length + 16, SeekOrigin.Begin)
 			w.Write(DecMaxUsedBlock)
 			''
 			w.BaseStream.Seek(80, SeekOrigin.Begin)
-			w.Write(Test.Length + t.Length + tds.Length + x.Length + bds.Length + a.Length + b.Length + l.Length + TdsCore.Length + td.Length + bd_.Length + bd.Length + b_.Length + 16)
+			w.Write(Test.Length + Testing_Header.Length + Texture_Data.Length + Texturing_Header.Length + Bump_Data.Length + Bumping_Header.Length + HTexture_Data.Length + Loading_Header.Length + TextureMode_Data.Length + TextureDiffuse_Header.Length + BumpMode_Data.Length + BumpDiffuse_Header.Length + HTextureMode_Data.Length + 16)
 			''
 			w.BaseStream.Seek(0, SeekOrigin.Begin)
 			' Byte 0 holds the entry count that ReadHeader loops over; a list of 255 or more items
@@ -153,122 +153,122 @@ Partial Public Class MainForm
 					' entries and to +8 of their block headers; the last three sections get the
 					' same pair for every size.
 					w.BaseStream.Seek(12, SeekOrigin.Begin)
-					Dim X1024 As Integer = &H80090
-					w.Write(X1024)
+					Dim TableSize As Integer = &H80090
+					w.Write(TableSize)
 					w.BaseStream.Seek(24, SeekOrigin.Begin)
-					w.Write(X1024)
+					w.Write(TableSize)
 					w.BaseStream.Seek(36, SeekOrigin.Begin)
-					w.Write(X1024)
+					w.Write(TableSize)
 					' These seeks use the starts recomputed above, so these writes land in the new
 					' block headers, not the old positions.
 					w.BaseStream.Seek(Testing_Start + 8, SeekOrigin.Begin)
-					Dim X1024buffer As Integer = &H80080
-					w.Write(X1024buffer)
+					Dim HeaderSize As Integer = &H80080
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Texturing_Start + 8, SeekOrigin.Begin)
-					w.Write(X1024buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Bumping_Start + 8, SeekOrigin.Begin)
-					w.Write(X1024buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(48, SeekOrigin.Begin)
-					Dim X1024_1 As Integer = &H8090 ''Fix Size
-					w.Write(X1024_1)
+					Dim FixedTableSize As Integer = &H8090 ''Fix Size
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(60, SeekOrigin.Begin)
-					w.Write(X1024_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(72, SeekOrigin.Begin)
-					w.Write(X1024_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(Loading_Start + 8, SeekOrigin.Begin)
-					Dim X1024_2 As Integer = &H8080 ''Fix Size
-					w.Write(X1024_2)
+					Dim FixedHeaderSize As Integer = &H8080 ''Fix Size
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(TextureDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X1024_2)
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(BumpDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X1024_2)
+					w.Write(FixedHeaderSize)
 				Case 1
 					w.BaseStream.Seek(12, SeekOrigin.Begin)
-					Dim X2048 As Integer = &H2AB48
-					w.Write(X2048)
+					Dim TableSize As Integer = &H2AB48
+					w.Write(TableSize)
 					w.BaseStream.Seek(24, SeekOrigin.Begin)
-					w.Write(X2048)
+					w.Write(TableSize)
 					w.BaseStream.Seek(36, SeekOrigin.Begin)
-					w.Write(X2048)
+					w.Write(TableSize)
 					w.BaseStream.Seek(Testing_Start + 8, SeekOrigin.Begin)
-					Dim X2048buffer As Integer = &H2AB38
-					w.Write(X2048buffer)
+					Dim HeaderSize As Integer = &H2AB38
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Texturing_Start + 8, SeekOrigin.Begin)
-					w.Write(X2048buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Bumping_Start + 8, SeekOrigin.Begin)
-					w.Write(X2048buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(48, SeekOrigin.Begin)
-					Dim X2048_1 As Integer = &H8090 ''Fix Size
-					w.Write(X2048_1)
+					Dim FixedTableSize As Integer = &H8090 ''Fix Size
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(60, SeekOrigin.Begin)
-					w.Write(X2048_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(72, SeekOrigin.Begin)
-					w.Write(X2048_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(Loading_Start + 8, SeekOrigin.Begin)
-					Dim X2048_2 As Integer = &H8080 ''Fix Size
-					w.Write(X2048_2)
+					Dim FixedHeaderSize As Integer = &H8080 ''Fix Size
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(TextureDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X2048_2)
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(BumpDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X2048_2)
+					w.Write(FixedHeaderSize)
 				Case 2
 					w.BaseStream.Seek(12, SeekOrigin.Begin)
-					Dim X4096 As Integer = &H10090
-					w.Write(X4096)
+					Dim TableSize As Integer = &H10090
+					w.Write(TableSize)
 					w.BaseStream.Seek(24, SeekOrigin.Begin)
-					w.Write(X4096)
+					w.Write(TableSize)
 					w.BaseStream.Seek(36, SeekOrigin.Begin)
-					w.Write(X4096)
+					w.Write(TableSize)
 					w.BaseStream.Seek(Testing_Start + 8, SeekOrigin.Begin)
-					Dim X4096buffer As Integer = &H10080
-					w.Write(X4096buffer)
+					Dim HeaderSize As Integer = &H10080
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Texturing_Start + 8, SeekOrigin.Begin)
-					w.Write(X4096buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Bumping_Start + 8, SeekOrigin.Begin)
-					w.Write(X4096buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(48, SeekOrigin.Begin)
-					Dim X4096_1 As Integer = &H8090 ''Fix Size
-					w.Write(X4096_1)
+					Dim FixedTableSize As Integer = &H8090 ''Fix Size
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(60, SeekOrigin.Begin)
-					w.Write(X4096_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(72, SeekOrigin.Begin)
-					w.Write(X4096_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(Loading_Start + 8, SeekOrigin.Begin)
-					Dim X4096_2 As Integer = &H8080 ''Fix Size
-					w.Write(X4096_2)
+					Dim FixedHeaderSize As Integer = &H8080 ''Fix Size
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(TextureDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X4096_2)
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(BumpDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X4096_2)
+					w.Write(FixedHeaderSize)
 				Case 3
 					w.BaseStream.Seek(12, SeekOrigin.Begin)
-					Dim X128 As Integer = &H4090
-					w.Write(X128)
+					Dim TableSize As Integer = &H4090
+					w.Write(TableSize)
 					w.BaseStream.Seek(24, SeekOrigin.Begin)
-					w.Write(X128)
+					w.Write(TableSize)
 					w.BaseStream.Seek(36, SeekOrigin.Begin)
-					w.Write(X128)
+					w.Write(TableSize)
 					w.BaseStream.Seek(Testing_Start + 8, SeekOrigin.Begin)
-					Dim X128buffer As Integer = &H4080
-					w.Write(X128buffer)
+					Dim HeaderSize As Integer = &H4080
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Texturing_Start + 8, SeekOrigin.Begin)
-					w.Write(X128buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(Bumping_Start + 8, SeekOrigin.Begin)
-					w.Write(X128buffer)
+					w.Write(HeaderSize)
 					w.BaseStream.Seek(48, SeekOrigin.Begin)
-					Dim X128_1 As Integer = &H8090 ''Fix Size
-					w.Write(X128_1)
+					Dim FixedTableSize As Integer = &H8090 ''Fix Size
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(60, SeekOrigin.Begin)
-					w.Write(X128_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(72, SeekOrigin.Begin)
-					w.Write(X128_1)
+					w.Write(FixedTableSize)
 					w.BaseStream.Seek(Loading_Start + 8, SeekOrigin.Begin)
-					Dim X128_2 As Integer = &H8080 ''Fix Size
-					w.Write(X128_2)
+					Dim FixedHeaderSize As Integer = &H8080 ''Fix Size
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(TextureDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X128_2)
+					w.Write(FixedHeaderSize)
 					w.BaseStream.Seek(BumpDiffuse_Start + 8, SeekOrigin.Begin)
-					w.Write(X128_2)
+					w.Write(FixedHeaderSize)
 			End Select
 			' Four fixed 8-byte values, 32 bytes in all, are written after the sections; keep
 			' their values and order as they stand.
@@ -303,7 +303,7 @@ Partial Public Class MainForm
 			OpenFile.Filter = "Binary Pes File (*.Bin)|*.Bin"
 			If OpenFile.ShowDialog = DialogResult.OK Then
 				Manager.ClearPicturebox(MainForm.TextureBox_5)
-				Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Glove")
+				Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Glove")
 				TxtAdress.Text = OpenFile.FileName
 				' Earlier copies and unpacked output are removed first so a stale File.Bin.unzlib
 				' from a previous file can't be read if unpacking fails.
@@ -332,7 +332,7 @@ Partial Public Class MainForm
 		''' </summary>
 		Public Shared Function ReadHeader(ByVal FilePath As String, ByVal DataList As ListBox)
 			Dim r As System.IO.BinaryReader
-			Dim NoD As Byte
+			Dim EntryCount As Byte
 			Dim Index As Integer
 			Dim StartNumber As Integer
 			Dim StartPosition As Integer
@@ -342,8 +342,8 @@ Partial Public Class MainForm
 			DataList.Items.Clear()
 			r.BaseStream.Seek(0, SeekOrigin.Begin)
 			' Byte 0 is the number of table entries; zero leaves the list empty.
-			NoD = r.ReadByte
-			For i As Integer = StartNumber To (NoD - 1)
+			EntryCount = r.ReadByte
+			For i As Integer = StartNumber To (EntryCount - 1)
 				r.BaseStream.Seek(8 + (i * 12), SeekOrigin.Begin)
 				StartPosition = r.ReadInt32
 				' A zero start marks an empty slot; it is skipped, so list numbering counts only
@@ -359,7 +359,7 @@ Partial Public Class MainForm
 
 		Public Shared Function LoadTexture(ByVal FilePath As String, ByVal Index As Integer, ByVal TextureBox As PictureBox, ByVal WidthSizeBox As TextBox, ByVal HeightSizeBox As TextBox, ByVal Scroll As TrackBar)
 			Dim r As System.IO.BinaryReader
-			Dim Bitsin As System.Drawing.Bitmap
+			Dim Bmp As System.Drawing.Bitmap
 			Dim FileData As Byte()
 			Dim StartPosition As Integer
 			Dim EndPosition As Integer
@@ -391,10 +391,10 @@ Partial Public Class MainForm
 			If FileSys.FileExists(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds.bmp") Then Kill(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds.bmp")
 			File.WriteAllBytes(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds", FileData)
 			Winsar_Pes.Winsar_DDS2BMP(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds")
-			Bitsin = New Bitmap(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds.bmp")
-			TextureBox.Image = Bitsin
-			WidthSizeBox.Text = Bitsin.Width
-			HeightSizeBox.Text = Bitsin.Height
+			Bmp = New Bitmap(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds.bmp")
+			TextureBox.Image = Bmp
+			WidthSizeBox.Text = Bmp.Width
+			HeightSizeBox.Text = Bmp.Height
 			Manager.Texture.TextureType(Application.StartupPath & "\docs\Temp\Glove\Texture - " & Index & ".dds", MainForm.Glove_TextureType)
 			'Editing Progress And Pesbin_Texture_TypeBox For MaxSize
 			If WidthSizeBox.Text = "1024" And HeightSizeBox.Text = "1024" Then

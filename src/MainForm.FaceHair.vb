@@ -18,7 +18,7 @@ Partial Public Class MainForm
                 dlg.Filter = "Binary Pes File (*.Bin)|*.Bin"
                 If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Call MainForm.Manager.ClearPicturebox(MainForm.TextureBox_1)
-                    Call MainForm.Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
+                    Call MainForm.Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Face")
                     TxtAdress.Text = dlg.FileName
                     ' Leftovers from an earlier file are removed first so that ReadHeader can
                     ' never read a previous unpack.
@@ -42,7 +42,7 @@ Partial Public Class MainForm
                 dlg.Filter = "Binary Pes File (*.Bin)|*.Bin"
                 If dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Call MainForm.Manager.ClearPicturebox(MainForm.TextureBox_1)
-                    Call MainForm.Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")
+                    Call MainForm.Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Hair")
                     TxtAdress.Text = dlg.FileName
                     If MainForm.Fs.FileExists(Application.StartupPath & "\docs\Temp\Hair\File.Bin") = True Then Kill(Application.StartupPath & "\docs\Temp\Hair\File.Bin")
                     If MainForm.Fs.FileExists(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib") = True Then Kill(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib")
@@ -180,10 +180,10 @@ Partial Public Class MainForm
             Dim br As BinaryReader
             Dim HDBuffer_1() As Byte
             Dim Header_info() As Byte
-            Dim OldHeaer_Info() As Byte
-            Dim OldBufferLen As Integer
-            Dim NewBufferLen As Integer
-            Dim LastPartLen As Boolean
+            Dim Tail_Info() As Byte
+            Dim Block0Start As Integer
+            Dim Block1Start As Integer
+            Dim Block0IsLast As Boolean
             Dim PosCheck As Integer
             Dim DataPos As Integer
             Dim i As Integer
@@ -197,24 +197,24 @@ Partial Public Class MainForm
                 ' at 32 is block 0's offset and the Int32 at 44 is block 1's offset.
                 br = New BinaryReader(File.Open(UnzlibPath, FileMode.Open))
                 br.BaseStream.Seek(32, SeekOrigin.Begin)
-                OldBufferLen = br.ReadInt32
+                Block0Start = br.ReadInt32
                 br.BaseStream.Seek(44, SeekOrigin.Begin)
-                NewBufferLen = br.ReadInt32
-                LastPartLen = False
+                Block1Start = br.ReadInt32
+                Block0IsLast = False
                 ' A zero offset for block 1 means block 0 runs to the end of the file, so nothing
                 ' follows the texture and no offsets need shifting.
-                If NewBufferLen = 0 Then
-                    NewBufferLen = FileLen(UnzlibPath)
-                    LastPartLen = True
+                If Block1Start = 0 Then
+                    Block1Start = FileLen(UnzlibPath)
+                    Block0IsLast = True
 
                 End If
                 br.BaseStream.Seek(1, SeekOrigin.Begin)
                 ' This copies the bytes from offset 1 up to block 0's offset plus its 16-byte
                 ' prefix. Byte 0 is skipped because it is rewritten later as the block count.
-                Header_info = br.ReadBytes(OldBufferLen + 16)
-                If LastPartLen = False Then
-                    br.BaseStream.Seek(NewBufferLen, SeekOrigin.Begin)
-                    OldHeaer_Info = br.ReadBytes(FileLen(UnzlibPath) - NewBufferLen)
+                Header_info = br.ReadBytes(Block0Start + 16)
+                If Block0IsLast = False Then
+                    br.BaseStream.Seek(Block1Start, SeekOrigin.Begin)
+                    Tail_Info = br.ReadBytes(FileLen(UnzlibPath) - Block1Start)
                 End If
 
                 ' The Int32 at 40 + i*12 is the third field of entry i. When it is nonzero, the
@@ -238,13 +238,13 @@ Partial Public Class MainForm
                 HDBuffer_1 = File.ReadAllBytes(HDTexture)
                 bw.BaseStream.Seek(Header_info.Length, SeekOrigin.Begin)
                 bw.Write(HDBuffer_1)
-                If LastPartLen = False Then
+                If Block0IsLast = False Then
                     bw.BaseStream.Seek(Header_info.Length + HDBuffer_1.Length, SeekOrigin.Begin)
-                    bw.Write(OldHeaer_Info)
+                    bw.Write(Tail_Info)
                     ' SizeDif is how far the tail moved. For example, a 0x1010-byte header, a
                     ' 0x100000-byte texture and an old block 1 offset of 0x9000 give 0x101010 -
                     ' 0x9000 = 0xF8010, which is added to each later offset.
-                    SizeDif = (Header_info.Length + HDBuffer_1.Length) - NewBufferLen
+                    SizeDif = (Header_info.Length + HDBuffer_1.Length) - Block1Start
                     ' Each start read above is rewritten in the slot it came from; an empty slot
                     ' stays empty.
                     For i = 0 To 4
@@ -265,27 +265,27 @@ Partial Public Class MainForm
                     Case 0
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H100090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H100080)
                     Case 1
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H80090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H80080)
                     Case 2
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H2AB48)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H2AB38)
                     Case 3
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H10090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H10080)
                     Case 4
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H4090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H4080)
                 End Select
 
@@ -307,19 +307,19 @@ Partial Public Class MainForm
             If Hair = True Then
                 br = New BinaryReader(File.Open(UnzlibPath, FileMode.Open))
                 br.BaseStream.Seek(32, SeekOrigin.Begin)
-                OldBufferLen = br.ReadInt32
+                Block0Start = br.ReadInt32
                 br.BaseStream.Seek(44, SeekOrigin.Begin)
-                NewBufferLen = br.ReadInt32
-                LastPartLen = False
-                If NewBufferLen = 0 Then
-                    NewBufferLen = FileLen(UnzlibPath)
-                    LastPartLen = True
+                Block1Start = br.ReadInt32
+                Block0IsLast = False
+                If Block1Start = 0 Then
+                    Block1Start = FileLen(UnzlibPath)
+                    Block0IsLast = True
                 End If
                 br.BaseStream.Seek(1, SeekOrigin.Begin)
-                Header_info = br.ReadBytes(OldBufferLen + 16)
-                If LastPartLen = False Then
-                    br.BaseStream.Seek(NewBufferLen, SeekOrigin.Begin)
-                    OldHeaer_Info = br.ReadBytes(FileLen(UnzlibPath) - NewBufferLen)
+                Header_info = br.ReadBytes(Block0Start + 16)
+                If Block0IsLast = False Then
+                    br.BaseStream.Seek(Block1Start, SeekOrigin.Begin)
+                    Tail_Info = br.ReadBytes(FileLen(UnzlibPath) - Block1Start)
                 End If
                 br.Close()
 
@@ -329,9 +329,9 @@ Partial Public Class MainForm
                 HDBuffer_1 = File.ReadAllBytes(HDTexture)
                 bw.BaseStream.Seek(Header_info.Length, SeekOrigin.Begin)
                 bw.Write(HDBuffer_1)
-                If LastPartLen = False Then
+                If Block0IsLast = False Then
                     bw.BaseStream.Seek(Header_info.Length + HDBuffer_1.Length, SeekOrigin.Begin)
-                    bw.Write(OldHeaer_Info)
+                    bw.Write(Tail_Info)
                 End If
                 bw.BaseStream.Seek(0, SeekOrigin.Begin)
                 bw.Write(Convert.ToByte(DataList.Items.Count + 2))
@@ -342,22 +342,22 @@ Partial Public Class MainForm
                     Case 0
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H100090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H100080)
                     Case 1
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H2AB48)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H2AB38)
                     Case 2
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H10090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H10080)
                     Case 3
                         bw.BaseStream.Seek(36, SeekOrigin.Begin)
                         bw.Write(&H4090)
-                        bw.BaseStream.Seek(OldBufferLen + 8, SeekOrigin.Begin)
+                        bw.BaseStream.Seek(Block0Start + 8, SeekOrigin.Begin)
                         bw.Write(&H4080)
                 End Select
 
@@ -451,10 +451,10 @@ Partial Public Class MainForm
                 ' With several bumps, everything from block 1's offset onward is discarded, and
                 ' only the header and block 0 are kept.
                 br.BaseStream.Seek(44, SeekOrigin.Begin)
-                Dim OldBufferLen As Integer = br.ReadInt32
+                Dim Block1Start As Integer = br.ReadInt32
 
                 br.BaseStream.Seek(&H0, SeekOrigin.Begin)
-                Dim Header_Info As Byte() = br.ReadBytes(OldBufferLen)
+                Dim Header_Info As Byte() = br.ReadBytes(Block1Start)
                 br.Close()
 
                 bw = New BinaryWriter(File.Open(OutputFilePath, FileMode.Create))

@@ -12,27 +12,27 @@ Partial Class MainForm
         Public Shared Function HD(ByVal UnzlibPath As String, ByVal HDTexture As String, ByVal HDBump As String, ByVal HDHTexture As String, ByVal SizeIndex As Integer, ByVal DataList As ListBox)
             Dim DataReader As BinaryReader
             Dim DataWriter As BinaryWriter
-            Dim PostionData As Integer
+            Dim Position2 As Integer
 
             Dim TempFile As String = (Application.StartupPath & "\docs\Temp\hd.bin")
             DataReader = New BinaryReader(File.Open(UnzlibPath, FileMode.Open))
             DataReader.BaseStream.Seek(8, SeekOrigin.Begin)
-            Dim DataArray As Integer = DataReader.ReadInt32
+            Dim Position1 As Integer = DataReader.ReadInt32
             DataReader.BaseStream.Seek(20, SeekOrigin.Begin)
-            PostionData = DataReader.ReadInt32
+            Position2 = DataReader.ReadInt32
             DataReader.BaseStream.Seek(32, SeekOrigin.Begin)
-            Dim PostionData3 As Integer = DataReader.ReadInt32
+            Dim Position3 As Integer = DataReader.ReadInt32
             DataReader.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Everything before the first marker is copied as is, including the offset fields at
             ' 8, 20 and 32 and the flags at 12, 24 and 36. Those fields are patched further down.
-            Dim DataObject = DataReader.ReadBytes(DataArray)
+            Dim DataObject = DataReader.ReadBytes(Position1)
             ' Each marker is the first 16 bytes of its old section. The old texture bytes are
             ' dropped and only the markers are carried over.
-            DataReader.BaseStream.Seek(DataArray, SeekOrigin.Begin)
+            DataReader.BaseStream.Seek(Position1, SeekOrigin.Begin)
             Dim MapMarker = DataReader.ReadBytes(16)
-            DataReader.BaseStream.Seek(PostionData, SeekOrigin.Begin)
+            DataReader.BaseStream.Seek(Position2, SeekOrigin.Begin)
             Dim MapMarker2 = DataReader.ReadBytes(16)
-            DataReader.BaseStream.Seek(PostionData3, SeekOrigin.Begin)
+            DataReader.BaseStream.Seek(Position3, SeekOrigin.Begin)
             Dim MapMarker3 = DataReader.ReadBytes(16)
             DataReader.Close()
             DataWriter = New BinaryWriter(File.Open(TempFile, FileMode.Create))
@@ -42,7 +42,7 @@ Partial Class MainForm
             DataWriter.Write(MapMarker)
             'Write HD Texture inside tmp file
             Dim HDMap = File.ReadAllBytes(HDTexture)
-            ' The first marker stays at DataArray, so the offset at byte 8 needs no rewrite.
+            ' The first marker stays at Position1, so the offset at byte 8 needs no rewrite.
             DataWriter.BaseStream.Seek((DataObject.Length) + 16, SeekOrigin.Begin)
             DataWriter.Write(HDMap)
             DataWriter.BaseStream.Seek((DataObject.Length) + 16 + HDMap.Length, SeekOrigin.Begin)
@@ -54,24 +54,24 @@ Partial Class MainForm
             ' Set New Done Postion Of Sections & Textures Postions 
             DataWriter.BaseStream.Seek(20, SeekOrigin.Begin)
             ' The second marker now sits right after the first texture. For example, with
-            ' DataArray 64 and a 1000-byte HD map, 64 + 16 + 1000 = 1080.
+            ' Position1 64 and a 1000-byte HD map, 64 + 16 + 1000 = 1080.
             DataWriter.Write(DataObject.Length + MapMarker.Length + HDMap.Length)
             ' The local is refreshed so the flag writes below land in the new second marker and
             ' not in the old one. It must stay ahead of the Select Case.
-            PostionData = DataObject.Length + MapMarker.Length + HDMap.Length
+            Position2 = DataObject.Length + MapMarker.Length + HDMap.Length
             'Third Texture Repair of Born
             DataWriter.BaseStream.Seek((DataObject.Length) + 16 + HDMap.Length + 16 + BumpMap.Length, SeekOrigin.Begin)
             DataWriter.Write(MapMarker3)
 
-            Dim HMapMap = File.ReadAllBytes(HDHTexture)
+            Dim HMap = File.ReadAllBytes(HDHTexture)
             DataWriter.BaseStream.Seek((DataObject.Length) + 16 + HDMap.Length + 16 + BumpMap.Length + 16, SeekOrigin.Begin)
-            DataWriter.Write(HMapMap)
+            DataWriter.Write(HMap)
 
             DataWriter.BaseStream.Seek(32, SeekOrigin.Begin)
             ' The third marker comes after the bump map. Continuing the example with a 500-byte
             ' bump map, 64 + 16 + 1000 + 16 + 500 = 1596.
             DataWriter.Write(DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length)
-            PostionData3 = DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length
+            Position3 = DataObject.Length + MapMarker.Length + HDMap.Length + MapMarker2.Length + BumpMap.Length
             'Clear File
             DataWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             ' Only byte 0 is overwritten, with the entry count, at most the three blocks written.
@@ -80,81 +80,81 @@ Partial Class MainForm
             Select Case SizeIndex
                 Case 0
                     DataWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim CharRepair As Integer = &H100090
-                    DataWriter.Write(CharRepair)
+                    Dim TableSize As Integer = &H100090
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
 
 
                     ' Added Fix
-                    DataWriter.BaseStream.Seek((DataArray + 8), SeekOrigin.Begin)
-                    Dim CharRepair2 As Integer = &H100080
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData3 + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
+                    DataWriter.BaseStream.Seek((Position1 + 8), SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H100080
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position2 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position3 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
                 Case 1
 
                     DataWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim CharRepair As Integer = &H2AB48
-                    DataWriter.Write(CharRepair)
+                    Dim TableSize As Integer = &H2AB48
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
 
 
                     ' Added Fix
-                    DataWriter.BaseStream.Seek((DataArray + 8), SeekOrigin.Begin)
-                    Dim CharRepair2 As Integer = &H2AB38
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData3 + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
+                    DataWriter.BaseStream.Seek((Position1 + 8), SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H2AB38
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position2 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position3 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
                 Case 2
 
                     DataWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim CharRepair As Integer = &H10090
-                    DataWriter.Write(CharRepair)
+                    Dim TableSize As Integer = &H10090
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
 
 
                     ' Added Fix
-                    DataWriter.BaseStream.Seek((DataArray + 8), SeekOrigin.Begin)
-                    Dim CharRepair2 As Integer = &H10080
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData3 + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
+                    DataWriter.BaseStream.Seek((Position1 + 8), SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H10080
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position2 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position3 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
 
 
                 Case 3
 
                     DataWriter.BaseStream.Seek(12, SeekOrigin.Begin)
-                    Dim CharRepair As Integer = &H4090
-                    DataWriter.Write(CharRepair)
+                    Dim TableSize As Integer = &H4090
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(24, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
                     DataWriter.BaseStream.Seek(36, SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair)
+                    DataWriter.Write(TableSize)
 
 
                     ' Added Fix
-                    DataWriter.BaseStream.Seek((DataArray + 8), SeekOrigin.Begin)
-                    Dim CharRepair2 As Integer = &H4080
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
-                    DataWriter.BaseStream.Seek((PostionData3 + 8), SeekOrigin.Begin)
-                    DataWriter.Write(CharRepair2)
+                    DataWriter.BaseStream.Seek((Position1 + 8), SeekOrigin.Begin)
+                    Dim HeaderSize As Integer = &H4080
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position2 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
+                    DataWriter.BaseStream.Seek((Position3 + 8), SeekOrigin.Begin)
+                    DataWriter.Write(HeaderSize)
             End Select
             ' Writes a fixed trailer of four 64-bit values, 32 bytes in all, after the rebuilt
             ' content.
@@ -179,7 +179,7 @@ Partial Class MainForm
     End Class
     Public Class Truf
         Public Shared Function Open(ByVal TxtAdress As TextBox, ByVal HDProccess_btn As ToolStripButton, ByVal DataList As ListBox, ByVal progress As ProgressBar)
-            Dim TempFile2 As New Scripting.FileSystemObject
+            Dim FileSys As New Scripting.FileSystemObject
             MainForm.Split_Truf_Panel.Enabled = False
             Dim FileWin As New Winsar_Pes.WinsarPes
             Dim fd As OpenFileDialog = New OpenFileDialog()
@@ -189,7 +189,7 @@ Partial Class MainForm
 
             If fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Manager.ClearPicturebox(MainForm.TextureBox_6)
-                Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Truf")
+                Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Truf")
                 TxtAdress.Text = fd.FileName
                 If MainForm.Fs.FileExists(Application.StartupPath & "\docs\Temp\Truf\File.Bin") = True Then
                     Kill(Application.StartupPath & "\docs\Temp\Truf\File.Bin")
@@ -199,7 +199,7 @@ Partial Class MainForm
                 End If
                 ' Work is done on a copy in the temp folder, so the chosen file is untouched until
                 ' it is saved.
-                TempFile2.CopyFile(fd.FileName, Application.StartupPath & "\docs\Temp\Truf\File.Bin", True)
+                FileSys.CopyFile(fd.FileName, Application.StartupPath & "\docs\Temp\Truf\File.Bin", True)
 
                 ReadTexture(Application.StartupPath & "\docs\Temp\Truf\File.Bin", MainForm.TextureBox_6, MainForm.txt_TrufTexture_Width, MainForm.txt_TrufTexture_Height, MainForm.Truf_Image_Zoom_Slider)
                 DataList.Items.Clear()
@@ -222,7 +222,7 @@ Partial Class MainForm
             ' conversion or bitmap load leaves the boxes with cleared or old values, and nothing
             ' is reported.
             On Error Resume Next
-            Dim TempFile2 As New Scripting.FileSystemObject
+            Dim FileSys As New Scripting.FileSystemObject
             Scroll.Value = 0
             Dim FileWin As New Winsar_Pes.WinsarPes
             Dim DataReader As BinaryReader
@@ -231,14 +231,14 @@ Partial Class MainForm
             ' A Truf file is a 64-byte header followed directly by one DDS image.
             DataReader.BaseStream.Seek(64, SeekOrigin.Begin)
             ' For example, a 1,048,640-byte file gives 1,048,576 bytes of DDS data.
-            Dim Final As Integer = FileLen(FilePath) - 64
-            Dim DataObject = DataReader.ReadBytes(Final)
+            Dim TextureLength As Integer = FileLen(FilePath) - 64
+            Dim DataObject = DataReader.ReadBytes(TextureLength)
             DataReader.Close()
             Manager.ClearPicturebox(TextureBox)
-            If TempFile2.FileExists(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds") = True Then
+            If FileSys.FileExists(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds") = True Then
                 Kill(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds")
             End If
-            If TempFile2.FileExists(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds.bmp") = True Then
+            If FileSys.FileExists(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds.bmp") = True Then
                 Kill(Application.StartupPath & "\docs\Temp\Truf\Texture - " & count & ".dds.bmp")
             End If
             ' The fixed index 0 means each load overwrites the same temp texture files.
@@ -265,7 +265,7 @@ Partial Class MainForm
         Public Shared Function HD(ByVal UnzlibPath As String, ByVal HDTexture As String, ByVal DataList As ListBox)
             Dim DataReader As BinaryReader
             Dim DataWriter As BinaryWriter
-            Dim PostionData As Integer
+            Dim HeaderValue As Integer
             Dim TempFile As String = (Application.StartupPath & "\docs\Temp\hd.bin")
             DataReader = New BinaryReader(File.Open(UnzlibPath, FileMode.Open))
             DataReader.BaseStream.Seek(0, SeekOrigin.Begin)
@@ -275,13 +275,13 @@ Partial Class MainForm
             DataWriter = New BinaryWriter(File.Open(TempFile, FileMode.Create))
             DataWriter.BaseStream.Seek(0, SeekOrigin.Begin)
             DataWriter.Write(DataObject)
-            PostionData = &H555620
+            HeaderValue = &H555620
             DataWriter.BaseStream.Seek(8, SeekOrigin.Begin)
-            DataWriter.Write(PostionData)
-            PostionData = &H5555F8
+            DataWriter.Write(HeaderValue)
+            HeaderValue = &H5555F8
             DataWriter.BaseStream.Seek(28, SeekOrigin.Begin)
-            DataWriter.Write(PostionData)
-            PostionData = &H5555E8
+            DataWriter.Write(HeaderValue)
+            HeaderValue = &H5555E8
             DataWriter.BaseStream.Seek(56, SeekOrigin.Begin)
             ' The texture must start at byte 64, matching what ReadTexture skips.
             DataWriter.BaseStream.Seek(DataObject.Length, SeekOrigin.Begin)
@@ -324,12 +324,12 @@ Partial Class MainForm
         ''' Returns True only when the user confirms a target. On cancel it returns Nothing and
         ''' nothing is copied.
         ''' </summary>
-        Public Shared Function Save(ByVal Title As String, ByVal Filter As String, ByVal OrginalPath As String)
+        Public Shared Function Save(ByVal Title As String, ByVal Filter As String, ByVal OriginalPath As String)
             Dim fd As SaveFileDialog = New SaveFileDialog()
             fd.Title = Title
             fd.Filter = Filter
             If fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                FileCopy(OrginalPath, fd.FileName)
+                FileCopy(OriginalPath, fd.FileName)
                 Return True
             End If
         End Function
@@ -337,7 +337,7 @@ Partial Class MainForm
         ''' Deletes the folder and everything in it before recreating it. Callers lose any earlier
         ''' temp files in that path.
         ''' </summary>
-        Public Shared Function GenrateFolder(ByVal Path As String)
+        Public Shared Function GenerateFolder(ByVal Path As String)
             Dim FS As New Scripting.FileSystemObject
             If FS.FolderExists(Path) Then
                 FS.DeleteFolder(Path)
@@ -368,71 +368,71 @@ Partial Class MainForm
         Public Shared Function ReadSetting()
             Dim FS As New Scripting.FileSystemObject
             Dim TextRead As String
-            Dim Del As String
+            Dim Value As String
             If FS.FileExists(Application.StartupPath & "\Setting.sys") Then
                 TextRead = IO.File.ReadAllText(Application.StartupPath & "\Setting.sys")
-                Del = ""
+                Value = ""
                 If InStr(TextRead, "[Sizable]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[Sizable]") + Len("[Sizable]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[Sizable]") + Len("[Sizable]"), 1)
+                    If Int(Value) Then
                         MainForm.FormBorderStyle = Windows.Forms.FormBorderStyle.Sizable
                     Else
                         MainForm.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
                     End If
-                    Del = ""
+                    Value = ""
                 End If
                 If InStr(TextRead, "[ControlBox]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[ControlBox]") + Len("[ControlBox]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[ControlBox]") + Len("[ControlBox]"), 1)
+                    If Int(Value) Then
                         MainForm.ControlBox = True
                     Else
                         MainForm.ControlBox = False
                     End If
-                    Del = ""
+                    Value = ""
                 End If
                 If InStr(TextRead, "[Minimized]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[Minimized]") + Len("[Minimized]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[Minimized]") + Len("[Minimized]"), 1)
+                    If Int(Value) Then
                         MainForm.MinimizeBox = True
                     Else
                         MainForm.MinimizeBox = False
                     End If
-                    Del = ""
+                    Value = ""
                 End If
 
                 If InStr(TextRead, "[Maximized]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[Maximized]") + Len("[Maximized]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[Maximized]") + Len("[Maximized]"), 1)
+                    If Int(Value) Then
                         MainForm.MaximizeBox = True
                     Else
                         MainForm.MaximizeBox = False
                     End If
-                    Del = ""
+                    Value = ""
                 End If
                 If InStr(TextRead, "[TopMost]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[TopMost]") + Len("[TopMost]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[TopMost]") + Len("[TopMost]"), 1)
+                    If Int(Value) Then
                         MainForm.TopMost = True
                     Else
                         MainForm.TopMost = False
                     End If
-                    Del = ""
+                    Value = ""
                 End If
                 If InStr(TextRead, "[ShowInTaskbar]") Then
-                    Del = Mid(TextRead, InStr(TextRead, "[ShowInTaskbar]") + Len("[ShowInTaskbar]"), 1)
-                    If Int(Del) Then
+                    Value = Mid(TextRead, InStr(TextRead, "[ShowInTaskbar]") + Len("[ShowInTaskbar]"), 1)
+                    If Int(Value) Then
                         MainForm.ShowInTaskbar = True
                     Else
                         MainForm.ShowInTaskbar = False
                     End If
-                    Del = ""
+                    Value = ""
                 End If
                 If InStr(TextRead, "[Trans]") Then
                     ' [Trans] takes three characters.
-                    Del = Mid(TextRead, InStr(TextRead, "[Trans]") + Len("[Trans]"), 3)
+                    Value = Mid(TextRead, InStr(TextRead, "[Trans]") + Len("[Trans]"), 3)
                     ' Opacity is 0.1 plus the value divided by 100, so "050" gives 0.6.
-                    MainForm.Opacity = 0.1 + (Convert.ToInt16(Del) / 100)
-                    Del = ""
+                    MainForm.Opacity = 0.1 + (Convert.ToInt16(Value) / 100)
+                    Value = ""
                 End If
             End If
         End Function

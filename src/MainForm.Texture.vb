@@ -59,7 +59,7 @@ Partial Class MainForm
             ''' </summary>
             Public Shared Function Convert(ByVal Path As String, Optional ByVal BMP As Boolean = True, Optional ByVal JPG As Boolean = False, Optional ByVal PNG As Boolean = False, Optional ByVal GIF As Boolean = False, Optional ByVal DDS As Boolean = False)
                 Dim Winsar_Converter As New Winsar_Pes.WinsarPes
-                Dim stgdeftofile As New Scripting.FileSystemObject
+                Dim FileSys As New Scripting.FileSystemObject
 
 
                 If BMP = True Then
@@ -71,7 +71,7 @@ Partial Class MainForm
                         ' The copy below reads Path with ".bmp" appended, e.g. a.dds becomes
                         ' a.dds.bmp, and overwrites an existing target.
                         Winsar_Converter.Winsar_DDS2BMP(Path)
-                        stgdeftofile.CopyFile(Path & ".bmp", BMPDialog.FileName, True)
+                        FileSys.CopyFile(Path & ".bmp", BMPDialog.FileName, True)
                         Manager.CreateNotify("Texture(s) Successfully Converted And Saved", 5000, ToolTipIcon.Info)
                     End If
                 End If
@@ -82,7 +82,7 @@ Partial Class MainForm
 
                     If JPEGDialog.ShowDialog() = DialogResult.OK Then
                         Winsar_Converter.Winsar_DDS2JPG(Path)
-                        stgdeftofile.CopyFile(Path & ".jpg", JPEGDialog.FileName, True)
+                        FileSys.CopyFile(Path & ".jpg", JPEGDialog.FileName, True)
                         Manager.CreateNotify("Texture(s) Successfully Converted And Saved", 5000, ToolTipIcon.Info)
                     End If
                 End If
@@ -94,7 +94,7 @@ Partial Class MainForm
 
                     If PNGDialog.ShowDialog() = DialogResult.OK Then
                         Winsar_Converter.Winsar_DDS2PNG(Path)
-                        stgdeftofile.CopyFile(Path & ".png", PNGDialog.FileName, True)
+                        FileSys.CopyFile(Path & ".png", PNGDialog.FileName, True)
                         Manager.CreateNotify("Texture(s) Successfully Converted And Saved", 5000, ToolTipIcon.Info)
                     End If
                 End If
@@ -107,7 +107,7 @@ Partial Class MainForm
                     If GIFDialog.ShowDialog() = DialogResult.OK Then
                         Winsar_Converter.Winsar_DDS2GIF(Path)
 
-                        stgdeftofile.CopyFile(Path & ".gif", GIFDialog.FileName, True)
+                        FileSys.CopyFile(Path & ".gif", GIFDialog.FileName, True)
                         Manager.CreateNotify("Texture(s) Successfully Converted And Saved", 5000, ToolTipIcon.Info)
                     End If
                 End If
@@ -119,7 +119,7 @@ Partial Class MainForm
                     If DDSDialog.ShowDialog() = DialogResult.OK Then
                         ' DDS is saved by copying the source file unchanged, with no
                         ' conversion.
-                        stgdeftofile.CopyFile(Path, DDSDialog.FileName, True)
+                        FileSys.CopyFile(Path, DDSDialog.FileName, True)
                         Manager.CreateNotify("Texture(s) Successfully Converted And Saved", 5000, ToolTipIcon.Info)
                     End If
                 End If
@@ -130,18 +130,18 @@ Partial Class MainForm
             ''' </summary>
             Public Shared Function TextureType(ByVal Path As String, ByVal TxtType As TextBox)
                 ' OpenRead throws if the file does not exist; it reads beside other readers.
-                Dim ZhrDDSHeader As System.IO.BinaryReader = New System.IO.BinaryReader(System.IO.File.OpenRead(Path))
+                Dim HeaderReader As System.IO.BinaryReader = New System.IO.BinaryReader(System.IO.File.OpenRead(Path))
                 ' A file shorter than three bytes yields fewer characters, which never equal
                 ' "DDS".
-                TxtType.Text = System.Text.Encoding.UTF8.GetString(ZhrDDSHeader.ReadBytes(3))
+                TxtType.Text = System.Text.Encoding.UTF8.GetString(HeaderReader.ReadBytes(3))
                 If TxtType.Text = "DDS" Then
                     ' Offset 84 is the pixel-format FourCC in the standard DDS header: 4 magic
                     ' bytes plus 80 header bytes.
-                    ZhrDDSHeader.BaseStream.Seek(84, IO.SeekOrigin.Begin)
-                    TxtType.Text = TxtType.Text & " - " & System.Text.Encoding.UTF8.GetString(ZhrDDSHeader.ReadBytes(4))
+                    HeaderReader.BaseStream.Seek(84, IO.SeekOrigin.Begin)
+                    TxtType.Text = TxtType.Text & " - " & System.Text.Encoding.UTF8.GetString(HeaderReader.ReadBytes(4))
                 End If
                 ' Closing releases the file so it can be converted or copied afterwards.
-                ZhrDDSHeader.Close()
+                HeaderReader.Close()
             End Function
 
 

@@ -13,13 +13,13 @@ Partial Public Class MainForm
         If Started Then Return
         Started = True
         Shell("cmd.exe /C RegSvr32 Galteto_Pes.dll", AppWinStyle.MinimizedFocus)
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Ball")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Glove")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Truf")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Face")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Hair")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Ball")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Glove")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Truf")
         Manager.ReadSetting()
 
 
@@ -48,13 +48,13 @@ Partial Public Class MainForm
             ' confirms.
             On Error Resume Next
             Manager.ClearPicturebox(TextureBox_1)
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Ball")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Glove")
-            Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Truf")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Face")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Hair")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Ball")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Glove")
+            Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Truf")
             ' End stops the process without raising FormClosing or FormClosed. That is why this
             ' handler repeats the cleanup those handlers do and does not ask the quit question a
             ' second time. Disposing the icon takes it off the tray before End.
@@ -66,13 +66,13 @@ Partial Public Class MainForm
         ' Cleanup failures are ignored, so the splash close below always runs.
         On Error Resume Next
         Manager.ClearPicturebox(TextureBox_1)
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Face")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Hair")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Ball")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Glove")
-        Manager.GenrateFolder(Application.StartupPath & "\docs\Temp\Truf")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Face")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Hair")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Ball")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Boot-Perview")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Glove")
+        Manager.GenerateFolder(Application.StartupPath & "\docs\Temp\Truf")
         Notify.Icon.Dispose()
         SplashScreen.Close()
     End Sub

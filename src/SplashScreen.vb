@@ -17,10 +17,10 @@ Public Class SplashScreen
         End With
 
         ' Runs on every background repaint, not only the first.
-        LoadA()
+        ShowMainForm()
     End Sub
 
-    Private Function LoadA()
+    Private Function ShowMainForm()
 
         For I As Integer = 1 To 2000
 
