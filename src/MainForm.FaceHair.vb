@@ -10,7 +10,6 @@ Partial Public Class MainForm
             Dim fs As New Scripting.FileSystemObject
             Dim wp As Winsar_Pes.WinsarPes = New Winsar_Pes.WinsarPes
             Dim dlg As OpenFileDialog = New OpenFileDialog
-            Dim RealHeaderCount As Integer
             MainForm.Split_FaceHair_Panel.Enabled = False
             progress.Style = System.Windows.Forms.ProgressBarStyle.Marquee
             If Face = True Then
@@ -50,7 +49,7 @@ Partial Public Class MainForm
                     Call wp.Winsar_UnPack(Application.StartupPath & "\docs\Temp\Hair\File.Bin")
                     ' Face must be passed as False here, otherwise the face layout would be read
                     ' first and returned.
-                    RealHeaderCount = ReadHeader(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib", DataList, False, True)
+                    Call ReadHeader(Application.StartupPath & "\docs\Temp\Hair\File.Bin.unzlib", DataList, False, True)
                     HDProccess_btn.Enabled = True
                     Thread.SpinWait(10)
                     progress.Style = System.Windows.Forms.ProgressBarStyle.Blocks
@@ -226,7 +225,6 @@ Partial Public Class MainForm
                     PosCheck = br.ReadInt32
                     If PosCheck <> 0 Then
                         DataPoints(i) = br.ReadInt32
-                        SizeDif = DataPoints(i)
                     End If
                 Next
                 br.Close()
