@@ -94,12 +94,12 @@ Partial Public Class MainForm
             End If
             If Hair = True Then
                 Dim br As BinaryReader = New BinaryReader(File.Open(FilePath, FileMode.Open))
-                Dim OrignSize As Integer
+                Dim Block0Start As Integer
                 br.BaseStream.Seek(32, SeekOrigin.Begin)
-                OrignSize = br.ReadInt32
+                Block0Start = br.ReadInt32
                 ' Hair files carry one block. The list still gets a line, labelled 0, when that
                 ' block's offset is zero.
-                If OrignSize <> 0 Then RealHeaderCount = 1
+                If Block0Start <> 0 Then RealHeaderCount = 1
                 br.Close()
                 DataList.Items.Clear()
                 DataList.Items.Add("Data Block - " & RealHeaderCount)
@@ -385,26 +385,26 @@ Partial Public Class MainForm
             Dim OutputFilePath = Application.StartupPath & "\docs\Temp\hd.bin"
             Dim br As BinaryReader
             Dim bw As BinaryWriter
-            Dim BumpBuffer As Integer
-            Dim Bump2Buffer As Integer
+            Dim BumpStart As Integer
+            Dim NextStart As Integer
             Dim Header_1() As Byte
             Dim Header_2() As Byte
             Dim ImageCount As Byte
             If BumpCount = 1 Then
                 br = New BinaryReader(File.Open(UnzlibPath, FileMode.Open))
-                ' BumpBuffer is the chosen block's offset and Bump2Buffer is the next entry's
+                ' BumpStart is the chosen block's offset and NextStart is the next entry's
                 ' offset. For example, BumpIndex 2 reads offsets at 56 and 68, and the bytes
                 ' between them are dropped.
                 br.BaseStream.Seek(32 + (BumpIndex * 12), SeekOrigin.Begin)
-                BumpBuffer = br.ReadInt32
+                BumpStart = br.ReadInt32
                 br.BaseStream.Seek(32 + ((BumpIndex + 1) * 12), SeekOrigin.Begin)
-                Bump2Buffer = br.ReadInt32
+                NextStart = br.ReadInt32
                 ' A zero next offset marks the last block, which runs to the end of the file.
-                If Bump2Buffer = 0 Then Bump2Buffer = FileLen(UnzlibPath)
+                If NextStart = 0 Then NextStart = FileLen(UnzlibPath)
                 br.BaseStream.Seek(0, SeekOrigin.Begin)
-                Header_1 = br.ReadBytes(BumpBuffer)
-                br.BaseStream.Seek(Bump2Buffer, SeekOrigin.Begin)
-                Header_2 = br.ReadBytes(FileLen(UnzlibPath) - Bump2Buffer)
+                Header_1 = br.ReadBytes(BumpStart)
+                br.BaseStream.Seek(NextStart, SeekOrigin.Begin)
+                Header_2 = br.ReadBytes(FileLen(UnzlibPath) - NextStart)
                 br.BaseStream.Seek(0, SeekOrigin.Begin)
                 ImageCount = br.ReadByte
                 br.Close()
@@ -419,7 +419,7 @@ Partial Public Class MainForm
                 Dim Entry As Integer
                 For i As Integer = BumpIndex To ImageCount - 4
                     Entry = BitConverter.ToInt32(Header_1, 44 + (i * 12))
-                    If Entry <> 0 Then Entry -= Bump2Buffer - BumpBuffer
+                    If Entry <> 0 Then Entry -= NextStart - BumpStart
                     bw.BaseStream.Seek(32 + (i * 12), SeekOrigin.Begin)
                     bw.Write(Entry)
                     bw.Write(Header_1, 48 + (i * 12), 8)

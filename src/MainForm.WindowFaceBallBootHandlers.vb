@@ -104,10 +104,10 @@ Partial Public Class MainForm
 
     Private Sub btn_DisableBump_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DisableBump.Click
         ' The last argument is the highest valid index, e.g. 4 for a list of five entries.
-        Dim mesage As String = Face_Hair.DisableBump(Application.StartupPath & "\docs\Temp\Face\" & "File.Bin" & ".unzlib", List_FaceHair_Panel.SelectedIndex, List_FaceHair_Panel.Items.Count - 1)
+        Dim Result As String = Face_Hair.DisableBump(Application.StartupPath & "\docs\Temp\Face\" & "File.Bin" & ".unzlib", List_FaceHair_Panel.SelectedIndex, List_FaceHair_Panel.Items.Count - 1)
         ' Only these two results show a message. Any other return value falls through silently,
         ' and the code below still runs.
-        Select Case mesage
+        Select Case Result
             Case Is = "Much"
                 MsgBox("The Opened File Was Having More Than One Bump ." & vbNewLine & "All Of The Bumps In The File Disabled Successfull" & vbNewLine & _
 "The File Will Reload ... ", MsgBoxStyle.Exclamation)
