@@ -275,7 +275,7 @@ Public Class HDChanger
 
         'Edit The Temp File
         ' Load the image.
-        ' Just load image of format 1066
+        ' Just load it as a PNG image (Il.IL_PNG)
         Il.ilLoadL(Il.IL_PNG, IO.File.ReadAllBytes(Application.StartupPath & "\docs\Temp\Temp.png"), IO.File.ReadAllBytes(Application.StartupPath & "\docs\Temp\Temp.png").Length)
         ' Set the DDS saving type.
 
